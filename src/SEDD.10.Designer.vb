@@ -1,0 +1,764 @@
+Partial Public Class SEDD
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AnalysisAnalytesDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnBottles = New Global.System.Data.DataColumn("Bottles", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBottles)
+            Me.columnBottleType = New Global.System.Data.DataColumn("BottleType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBottleType)
+            Me.columnClientID = New Global.System.Data.DataColumn("ClientID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientID)
+            Me.columnClientMethodCategory = New Global.System.Data.DataColumn("ClientMethodCategory", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientMethodCategory)
+            Me.columnClientMethodCode = New Global.System.Data.DataColumn("ClientMethodCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientMethodCode)
+            Me.columnClientMethodID = New Global.System.Data.DataColumn("ClientMethodID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientMethodID)
+            Me.columnClientMethodModificationDescription = New Global.System.Data.DataColumn("ClientMethodModificationDescription", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientMethodModificationDescription)
+            Me.columnClientMethodModificationID = New Global.System.Data.DataColumn("ClientMethodModificationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientMethodModificationID)
+            Me.columnClientMethodName = New Global.System.Data.DataColumn("ClientMethodName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientMethodName)
+            Me.columnClientMethodSource = New Global.System.Data.DataColumn("ClientMethodSource", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientMethodSource)
+            Me.columnClientMethodType = New Global.System.Data.DataColumn("ClientMethodType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientMethodType)
+            Me.columnClientMethodVersion = New Global.System.Data.DataColumn("ClientMethodVersion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientMethodVersion)
+            Me.columnClientName = New Global.System.Data.DataColumn("ClientName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientName)
+            Me.columnClientSampleID = New Global.System.Data.DataColumn("ClientSampleID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientSampleID)
+            Me.columnCollectedDate = New Global.System.Data.DataColumn("CollectedDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCollectedDate)
+            Me.columnCollectedEndDate = New Global.System.Data.DataColumn("CollectedEndDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCollectedEndDate)
+            Me.columnComment = New Global.System.Data.DataColumn("Comment", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnComment)
+            Me.columnComposite = New Global.System.Data.DataColumn("Composite", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnComposite)
+            Me.columnCoolerID = New Global.System.Data.DataColumn("CoolerID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCoolerID)
+            Me.columnCustodyID = New Global.System.Data.DataColumn("CustodyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCustodyID)
+            Me.columnEquipmentBatch = New Global.System.Data.DataColumn("EquipmentBatch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEquipmentBatch)
+            Me.columnFiltered = New Global.System.Data.DataColumn("Filtered", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFiltered)
+            Me.columnLabContract = New Global.System.Data.DataColumn("LabContract", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabContract)
+            Me.columnLabContractModificationDescription = New Global.System.Data.DataColumn("LabContractModificationDescription", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabContractModificationDescription)
+            Me.columnLabContractModificationID = New Global.System.Data.DataColumn("LabContractModificationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabContractModificationID)
+            Me.columnLabID = New Global.System.Data.DataColumn("LabID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabID)
+            Me.columnLabMethodID = New Global.System.Data.DataColumn("LabMethodID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabMethodID)
+            Me.columnLabMethodName = New Global.System.Data.DataColumn("LabMethodName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabMethodName)
+            Me.columnLabName = New Global.System.Data.DataColumn("LabName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabName)
+            Me.columnLabReceiptDate = New Global.System.Data.DataColumn("LabReceiptDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabReceiptDate)
+            Me.columnLabReportingBatch = New Global.System.Data.DataColumn("LabReportingBatch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabReportingBatch)
+            Me.columnLabSampleID = New Global.System.Data.DataColumn("LabSampleID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabSampleID)
+            Me.columnLocationID = New Global.System.Data.DataColumn("LocationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocationID)
+            Me.columnLocationName = New Global.System.Data.DataColumn("LocationName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocationName)
+            Me.columnMatrixID = New Global.System.Data.DataColumn("MatrixID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMatrixID)
+            Me.columnMatrixMedium = New Global.System.Data.DataColumn("MatrixMedium", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMatrixMedium)
+            Me.columnMethodBatch = New Global.System.Data.DataColumn("MethodBatch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodBatch)
+            Me.columnMethodCategory = New Global.System.Data.DataColumn("MethodCategory", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodCategory)
+            Me.columnMethodCode = New Global.System.Data.DataColumn("MethodCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodCode)
+            Me.columnMethodID = New Global.System.Data.DataColumn("MethodID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodID)
+            Me.columnMethodLevel = New Global.System.Data.DataColumn("MethodLevel", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodLevel)
+            Me.columnMethodModificationDescription = New Global.System.Data.DataColumn("MethodModificationDescription", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodModificationDescription)
+            Me.columnMethodModificationID = New Global.System.Data.DataColumn("MethodModificationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodModificationID)
+            Me.columnMethodName = New Global.System.Data.DataColumn("MethodName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodName)
+            Me.columnMethodSource = New Global.System.Data.DataColumn("MethodSource", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodSource)
+            Me.columnMethodType = New Global.System.Data.DataColumn("MethodType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodType)
+            Me.columnMethodVersion = New Global.System.Data.DataColumn("MethodVersion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodVersion)
+            Me.columnOriginalClientSampleID = New Global.System.Data.DataColumn("OriginalClientSampleID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOriginalClientSampleID)
+            Me.columnOriginalLabSampleID = New Global.System.Data.DataColumn("OriginalLabSampleID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOriginalLabSampleID)
+            Me.columnPhaseAnalyzed = New Global.System.Data.DataColumn("PhaseAnalyzed", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPhaseAnalyzed)
+            Me.columnPreservative = New Global.System.Data.DataColumn("Preservative", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPreservative)
+            Me.columnProjectID = New Global.System.Data.DataColumn("ProjectID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProjectID)
+            Me.columnProjectName = New Global.System.Data.DataColumn("ProjectName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProjectName)
+            Me.columnQCCategory = New Global.System.Data.DataColumn("QCCategory", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQCCategory)
+            Me.columnQCLinkage = New Global.System.Data.DataColumn("QCLinkage", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQCLinkage)
+            Me.columnQCType = New Global.System.Data.DataColumn("QCType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQCType)
+            Me.columnQuarantine = New Global.System.Data.DataColumn("Quarantine", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQuarantine)
+            Me.columnSamplingBatch = New Global.System.Data.DataColumn("SamplingBatch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSamplingBatch)
+            Me.columnShippingBatch = New Global.System.Data.DataColumn("ShippingBatch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShippingBatch)
+            Me.columnSiteID = New Global.System.Data.DataColumn("SiteID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSiteID)
+            Me.columnSiteName = New Global.System.Data.DataColumn("SiteName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSiteName)
+            Me.columnStorageBatch = New Global.System.Data.DataColumn("StorageBatch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStorageBatch)
+            Me.columnA_AliquotAmount = New Global.System.Data.DataColumn("A_AliquotAmount", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_AliquotAmount)
+            Me.columnA_AliquotAmountUnits = New Global.System.Data.DataColumn("A_AliquotAmountUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_AliquotAmountUnits)
+            Me.columnA_AnalysisBatch = New Global.System.Data.DataColumn("A_AnalysisBatch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_AnalysisBatch)
+            Me.columnA_AnalysisBatchEnd = New Global.System.Data.DataColumn("A_AnalysisBatchEnd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_AnalysisBatchEnd)
+            Me.columnA_AnalysisDuration = New Global.System.Data.DataColumn("A_AnalysisDuration", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_AnalysisDuration)
+            Me.columnA_AnalysisDurationUnits = New Global.System.Data.DataColumn("A_AnalysisDurationUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_AnalysisDurationUnits)
+            Me.columnA_AnalysisGroupID = New Global.System.Data.DataColumn("A_AnalysisGroupID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_AnalysisGroupID)
+            Me.columnA_AnalysisType = New Global.System.Data.DataColumn("A_AnalysisType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_AnalysisType)
+            Me.columnA_Analyst = New Global.System.Data.DataColumn("A_Analyst", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_Analyst)
+            Me.columnA_AnalyzedAmount = New Global.System.Data.DataColumn("A_AnalyzedAmount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_AnalyzedAmount)
+            Me.columnA_AnalyzedAmountUnits = New Global.System.Data.DataColumn("A_AnalyzedAmountUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_AnalyzedAmountUnits)
+            Me.columnA_AnalyzedDate = New Global.System.Data.DataColumn("A_AnalyzedDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_AnalyzedDate)
+            Me.columnA_BackgroundCorrection = New Global.System.Data.DataColumn("A_BackgroundCorrection", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_BackgroundCorrection)
+            Me.columnA_BackgroundRawData = New Global.System.Data.DataColumn("A_BackgroundRawData", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_BackgroundRawData)
+            Me.columnA_BackgroundType = New Global.System.Data.DataColumn("A_BackgroundType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_BackgroundType)
+            Me.columnA_BottleID = New Global.System.Data.DataColumn("A_BottleID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_BottleID)
+            Me.columnA_ClientAnalysisID = New Global.System.Data.DataColumn("A_ClientAnalysisID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_ClientAnalysisID)
+            Me.columnA_ClientMethodCode = New Global.System.Data.DataColumn("A_ClientMethodCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_ClientMethodCode)
+            Me.columnA_ClientMethodID = New Global.System.Data.DataColumn("A_ClientMethodID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_ClientMethodID)
+            Me.columnA_ClientMethodModificationDescription = New Global.System.Data.DataColumn("A_ClientMethodModificationDescription", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_ClientMethodModificationDescription)
+            Me.columnA_ClientMethodModificationID = New Global.System.Data.DataColumn("A_ClientMethodModificationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_ClientMethodModificationID)
+            Me.columnA_ClientMethodName = New Global.System.Data.DataColumn("A_ClientMethodName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_ClientMethodName)
+            Me.columnA_ClientMethodSource = New Global.System.Data.DataColumn("A_ClientMethodSource", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_ClientMethodSource)
+            Me.columnA_ClientMethodVersion = New Global.System.Data.DataColumn("A_ClientMethodVersion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_ClientMethodVersion)
+            Me.columnA_Column = New Global.System.Data.DataColumn("A_Column", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_Column)
+            Me.columnA_ColumnInternalDiameter = New Global.System.Data.DataColumn("A_ColumnInternalDiameter", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_ColumnInternalDiameter)
+            Me.columnA_ColumnInternalDiameterUnits = New Global.System.Data.DataColumn("A_ColumnInternalDiameterUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_ColumnInternalDiameterUnits)
+            Me.columnA_ColumnLength = New Global.System.Data.DataColumn("A_ColumnLength", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_ColumnLength)
+            Me.columnA_ColumnLengthUnits = New Global.System.Data.DataColumn("A_ColumnLengthUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_ColumnLengthUnits)
+            Me.columnA_Comment = New Global.System.Data.DataColumn("A_Comment", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_Comment)
+            Me.columnA_ConfirmationAnalysisID = New Global.System.Data.DataColumn("A_ConfirmationAnalysisID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_ConfirmationAnalysisID)
+            Me.columnA_Counts = New Global.System.Data.DataColumn("A_Counts", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_Counts)
+            Me.columnA_CountsUncertainty = New Global.System.Data.DataColumn("A_CountsUncertainty", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_CountsUncertainty)
+            Me.columnA_CountsUncertaintyConfidenceLevel = New Global.System.Data.DataColumn("A_CountsUncertaintyConfidenceLevel", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_CountsUncertaintyConfidenceLevel)
+            Me.columnA_CountsUncertaintyDetermination = New Global.System.Data.DataColumn("A_CountsUncertaintyDetermination", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_CountsUncertaintyDetermination)
+            Me.columnA_CountsUncertaintyIntervalType = New Global.System.Data.DataColumn("A_CountsUncertaintyIntervalType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_CountsUncertaintyIntervalType)
+            Me.columnA_CountsUncertaintyLimitHigh = New Global.System.Data.DataColumn("A_CountsUncertaintyLimitHigh", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_CountsUncertaintyLimitHigh)
+            Me.columnA_CountsUncertaintyLimitLow = New Global.System.Data.DataColumn("A_CountsUncertaintyLimitLow", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_CountsUncertaintyLimitLow)
+            Me.columnA_CountsUncertaintyType = New Global.System.Data.DataColumn("A_CountsUncertaintyType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_CountsUncertaintyType)
+            Me.columnA_CountsUnits = New Global.System.Data.DataColumn("A_CountsUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_CountsUnits)
+            Me.columnA_DetectorID = New Global.System.Data.DataColumn("A_DetectorID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_DetectorID)
+            Me.columnA_DetectorType = New Global.System.Data.DataColumn("A_DetectorType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_DetectorType)
+            Me.columnA_DilutionFactor = New Global.System.Data.DataColumn("A_DilutionFactor", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_DilutionFactor)
+            Me.columnA_Efficiency = New Global.System.Data.DataColumn("A_Efficiency", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_Efficiency)
+            Me.columnA_HeatedPurge = New Global.System.Data.DataColumn("A_HeatedPurge", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_HeatedPurge)
+            Me.columnA_Inclusion = New Global.System.Data.DataColumn("A_Inclusion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_Inclusion)
+            Me.columnA_InjectionVolume = New Global.System.Data.DataColumn("A_InjectionVolume", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_InjectionVolume)
+            Me.columnA_InjectionVolumeUnits = New Global.System.Data.DataColumn("A_InjectionVolumeUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_InjectionVolumeUnits)
+            Me.columnA_InstrumentID = New Global.System.Data.DataColumn("A_InstrumentID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_InstrumentID)
+            Me.columnA_InterelementCorrection = New Global.System.Data.DataColumn("A_InterelementCorrection", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_InterelementCorrection)
+            Me.columnA_LabAnalysisID = New Global.System.Data.DataColumn("A_LabAnalysisID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_LabAnalysisID)
+            Me.columnA_LabFileID = New Global.System.Data.DataColumn("A_LabFileID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_LabFileID)
+            Me.columnA_LabID = New Global.System.Data.DataColumn("A_LabID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_LabID)
+            Me.columnA_LabMethodID = New Global.System.Data.DataColumn("A_LabMethodID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_LabMethodID)
+            Me.columnA_LabMethodName = New Global.System.Data.DataColumn("A_LabMethodName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_LabMethodName)
+            Me.columnA_LabName = New Global.System.Data.DataColumn("A_LabName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_LabName)
+            Me.columnA_MethodCode = New Global.System.Data.DataColumn("A_MethodCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_MethodCode)
+            Me.columnA_MethodID = New Global.System.Data.DataColumn("A_MethodID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_MethodID)
+            Me.columnA_MethodModificationDescription = New Global.System.Data.DataColumn("A_MethodModificationDescription", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_MethodModificationDescription)
+            Me.columnA_MethodModificationID = New Global.System.Data.DataColumn("A_MethodModificationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_MethodModificationID)
+            Me.columnA_MethodName = New Global.System.Data.DataColumn("A_MethodName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_MethodName)
+            Me.columnA_MethodSource = New Global.System.Data.DataColumn("A_MethodSource", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_MethodSource)
+            Me.columnA_MethodType = New Global.System.Data.DataColumn("A_MethodType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_MethodType)
+            Me.columnA_MethodVersion = New Global.System.Data.DataColumn("A_MethodVersion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_MethodVersion)
+            Me.columnA_OriginalLabAnalysisID = New Global.System.Data.DataColumn("A_OriginalLabAnalysisID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_OriginalLabAnalysisID)
+            Me.columnA_PreparationBatch = New Global.System.Data.DataColumn("A_PreparationBatch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_PreparationBatch)
+            Me.columnA_ProcedureID = New Global.System.Data.DataColumn("A_ProcedureID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_ProcedureID)
+            Me.columnA_ProcedureName = New Global.System.Data.DataColumn("A_ProcedureName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_ProcedureName)
+            Me.columnA_ReferenceDate = New Global.System.Data.DataColumn("A_ReferenceDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_ReferenceDate)
+            Me.columnA_ResultBasis = New Global.System.Data.DataColumn("A_ResultBasis", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_ResultBasis)
+            Me.columnA_RunBatch = New Global.System.Data.DataColumn("A_RunBatch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_RunBatch)
+            Me.columnA_SampleAmount = New Global.System.Data.DataColumn("A_SampleAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_SampleAmount)
+            Me.columnA_SampleAmountUnits = New Global.System.Data.DataColumn("A_SampleAmountUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_SampleAmountUnits)
+            Me.columnA_Temperature = New Global.System.Data.DataColumn("A_Temperature", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_Temperature)
+            Me.columnA_TemperatureUnits = New Global.System.Data.DataColumn("A_TemperatureUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_TemperatureUnits)
+            Me.columnA_Wavelength = New Global.System.Data.DataColumn("A_Wavelength", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_Wavelength)
+            Me.columnA_WavelengthUnits = New Global.System.Data.DataColumn("A_WavelengthUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_WavelengthUnits)
+            Me.columnA_Yield = New Global.System.Data.DataColumn("A_Yield", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_Yield)
+            Me.columnA_A_AmountAdded = New Global.System.Data.DataColumn("A_A_AmountAdded", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_AmountAdded)
+            Me.columnA_A_AmountAddedUnits = New Global.System.Data.DataColumn("A_A_AmountAddedUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_AmountAddedUnits)
+            Me.columnA_A_AmountAddedLocation = New Global.System.Data.DataColumn("A_A_AmountAddedLocation", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_AmountAddedLocation)
+            Me.columnA_A_AnalyteGroupID = New Global.System.Data.DataColumn("A_A_AnalyteGroupID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_AnalyteGroupID)
+            Me.columnA_A_AnalyteName = New Global.System.Data.DataColumn("A_A_AnalyteName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_AnalyteName)
+            Me.columnA_A_AnalyteNameContext = New Global.System.Data.DataColumn("A_A_AnalyteNameContext", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_AnalyteNameContext)
+            Me.columnA_A_AnalyteType = New Global.System.Data.DataColumn("A_A_AnalyteType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_AnalyteType)
+            Me.columnA_A_BiasErrorRatio = New Global.System.Data.DataColumn("A_A_BiasErrorRatio", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_BiasErrorRatio)
+            Me.columnA_A_CalibrationBasis = New Global.System.Data.DataColumn("A_A_CalibrationBasis", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_CalibrationBasis)
+            Me.columnA_A_CalibrationFactor = New Global.System.Data.DataColumn("A_A_CalibrationFactor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_CalibrationFactor)
+            Me.columnA_A_CalibrationFactorUnits = New Global.System.Data.DataColumn("A_A_CalibrationFactorUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_CalibrationFactorUnits)
+            Me.columnA_A_CalibrationType = New Global.System.Data.DataColumn("A_A_CalibrationType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_CalibrationType)
+            Me.columnA_A_CASRegistryNumber = New Global.System.Data.DataColumn("A_A_CASRegistryNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_CASRegistryNumber)
+            Me.columnA_A_ClientAnalyteID = New Global.System.Data.DataColumn("A_A_ClientAnalyteID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ClientAnalyteID)
+            Me.columnA_A_ClientAnalyteName = New Global.System.Data.DataColumn("A_A_ClientAnalyteName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ClientAnalyteName)
+            Me.columnA_A_Coeffa0 = New Global.System.Data.DataColumn("A_A_Coeffa0", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_Coeffa0)
+            Me.columnA_A_Coeffa1 = New Global.System.Data.DataColumn("A_A_Coeffa1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_Coeffa1)
+            Me.columnA_A_Coeffa2 = New Global.System.Data.DataColumn("A_A_Coeffa2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_Coeffa2)
+            Me.columnA_A_Coeffa3 = New Global.System.Data.DataColumn("A_A_Coeffa3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_Coeffa3)
+            Me.columnA_A_CoeffOfDetermination = New Global.System.Data.DataColumn("A_A_CoeffOfDetermination", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_CoeffOfDetermination)
+            Me.columnA_A_CoeffOfDeterminationLimitLow = New Global.System.Data.DataColumn("A_A_CoeffOfDeterminationLimitLow", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_CoeffOfDeterminationLimitLow)
+            Me.columnA_A_CoeffOfDeterminationLimitType = New Global.System.Data.DataColumn("A_A_CoeffOfDeterminationLimitType", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_CoeffOfDeterminationLimitType)
+            Me.columnA_A_Comment = New Global.System.Data.DataColumn("A_A_Comment", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_Comment)
+            Me.columnA_A_CorrelationCoeff = New Global.System.Data.DataColumn("A_A_CorrelationCoeff", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_CorrelationCoeff)
+            Me.columnA_A_CorrelationCoeffLimitLow = New Global.System.Data.DataColumn("A_A_CorrelationCoeffLimitLow", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_CorrelationCoeffLimitLow)
+            Me.columnA_A_CorrelationCoeffLimitType = New Global.System.Data.DataColumn("A_A_CorrelationCoeffLimitType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_CorrelationCoeffLimitType)
+            Me.columnA_A_Counts = New Global.System.Data.DataColumn("A_A_Counts", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_Counts)
+            Me.columnA_A_CountsUncertainty = New Global.System.Data.DataColumn("A_A_CountsUncertainty", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_CountsUncertainty)
+            Me.columnA_A_CountsUncertaintyConfidenceLevel = New Global.System.Data.DataColumn("A_A_CountsUncertaintyConfidenceLevel", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_CountsUncertaintyConfidenceLevel)
+            Me.columnA_A_CountsUncertaintyDetermination = New Global.System.Data.DataColumn("A_A_CountsUncertaintyDetermination", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_CountsUncertaintyDetermination)
+            Me.columnA_A_CountsUncertaintyIntervalType = New Global.System.Data.DataColumn("A_A_CountsUncertaintyIntervalType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_CountsUncertaintyIntervalType)
+            Me.columnA_A_CountsUncertaintyLimitHigh = New Global.System.Data.DataColumn("A_A_CountsUncertaintyLimitHigh", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_CountsUncertaintyLimitHigh)
+            Me.columnA_A_CountsUncertaintyLimitLow = New Global.System.Data.DataColumn("A_A_CountsUncertaintyLimitLow", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_CountsUncertaintyLimitLow)
+            Me.columnA_A_CountsUncertaintyType = New Global.System.Data.DataColumn("A_A_CountsUncertaintyType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_CountsUncertaintyType)
+            Me.columnA_A_CountsUnits = New Global.System.Data.DataColumn("A_A_CountsUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_CountsUnits)
+            Me.columnA_A_DetectionLimit = New Global.System.Data.DataColumn("A_A_DetectionLimit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_DetectionLimit)
+            Me.columnA_A_DetectionLimitType = New Global.System.Data.DataColumn("A_A_DetectionLimitType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_DetectionLimitType)
+            Me.columnA_A_DetectionLimitUnits = New Global.System.Data.DataColumn("A_A_DetectionLimitUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_DetectionLimitUnits)
+            Me.columnA_A_DifferenceErrorRatio = New Global.System.Data.DataColumn("A_A_DifferenceErrorRatio", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_DifferenceErrorRatio)
+            Me.columnA_A_ExpectedResult = New Global.System.Data.DataColumn("A_A_ExpectedResult", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ExpectedResult)
+            Me.columnA_A_ExpectedResultUncertainty = New Global.System.Data.DataColumn("A_A_ExpectedResultUncertainty", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ExpectedResultUncertainty)
+            Me.columnA_A_ExpectedResultUncertaintyConfidenceLevel = New Global.System.Data.DataColumn("A_A_ExpectedResultUncertaintyConfidenceLevel", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ExpectedResultUncertaintyConfidenceLevel)
+            Me.columnA_A_ExpectedResultUncertaintyDetermination = New Global.System.Data.DataColumn("A_A_ExpectedResultUncertaintyDetermination", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ExpectedResultUncertaintyDetermination)
+            Me.columnA_A_ExpectedResultUncertaintyIntervalType = New Global.System.Data.DataColumn("A_A_ExpectedResultUncertaintyIntervalType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ExpectedResultUncertaintyIntervalType)
+            Me.columnA_A_ExpectedResultUncertaintyLimitHigh = New Global.System.Data.DataColumn("A_A_ExpectedResultUncertaintyLimitHigh", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ExpectedResultUncertaintyLimitHigh)
+            Me.columnA_A_ExpectedResultUncertaintyLimitLow = New Global.System.Data.DataColumn("A_A_ExpectedResultUncertaintyLimitLow", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ExpectedResultUncertaintyLimitLow)
+            Me.columnA_A_ExpectedResultUncertaintyType = New Global.System.Data.DataColumn("A_A_ExpectedResultUncertaintyType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ExpectedResultUncertaintyType)
+            Me.columnA_A_ExpectedResultUncertaintyUnits = New Global.System.Data.DataColumn("A_A_ExpectedResultUncertaintyUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ExpectedResultUncertaintyUnits)
+            Me.columnA_A_ExpectedResultUnits = New Global.System.Data.DataColumn("A_A_ExpectedResultUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ExpectedResultUnits)
+            Me.columnA_A_IntermediateResult = New Global.System.Data.DataColumn("A_A_IntermediateResult", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_IntermediateResult)
+            Me.columnA_A_IntermediateResultLimitHigh = New Global.System.Data.DataColumn("A_A_IntermediateResultLimitHigh", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_IntermediateResultLimitHigh)
+            Me.columnA_A_IntermediateResultLimitLow = New Global.System.Data.DataColumn("A_A_IntermediateResultLimitLow", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_IntermediateResultLimitLow)
+            Me.columnA_A_IntermediateResultLimitType = New Global.System.Data.DataColumn("A_A_IntermediateResultLimitType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_IntermediateResultLimitType)
+            Me.columnA_A_IntermediateResultUnits = New Global.System.Data.DataColumn("A_A_IntermediateResultUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_IntermediateResultUnits)
+            Me.columnA_A_LabAnalyteID = New Global.System.Data.DataColumn("A_A_LabAnalyteID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_LabAnalyteID)
+            Me.columnA_A_LabQualifiers = New Global.System.Data.DataColumn("A_A_LabQualifiers", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_LabQualifiers)
+            Me.columnA_A_LotNumber = New Global.System.Data.DataColumn("A_A_LotNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_LotNumber)
+            Me.columnA_A_Mass = New Global.System.Data.DataColumn("A_A_Mass", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_Mass)
+            Me.columnA_A_MassLimitHigh = New Global.System.Data.DataColumn("A_A_MassLimitHigh", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_MassLimitHigh)
+            Me.columnA_A_MassLimitLow = New Global.System.Data.DataColumn("A_A_MassLimitLow", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_MassLimitLow)
+            Me.columnA_A_MassLimitType = New Global.System.Data.DataColumn("A_A_MassLimitType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_MassLimitType)
+            Me.columnA_A_MassUnits = New Global.System.Data.DataColumn("A_A_MassUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_MassUnits)
+            Me.columnA_A_MeanCalibrationFactor = New Global.System.Data.DataColumn("A_A_MeanCalibrationFactor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_MeanCalibrationFactor)
+            Me.columnA_A_MeanCalibrationFactorUnits = New Global.System.Data.DataColumn("A_A_MeanCalibrationFactorUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_MeanCalibrationFactorUnits)
+            Me.columnA_A_MeanRRF = New Global.System.Data.DataColumn("A_A_MeanRRF", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_MeanRRF)
+            Me.columnA_A_MeanRRFLimitLow = New Global.System.Data.DataColumn("A_A_MeanRRFLimitLow", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_MeanRRFLimitLow)
+            Me.columnA_A_MeanRRFLimitType = New Global.System.Data.DataColumn("A_A_MeanRRFLimitType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_MeanRRFLimitType)
+            Me.columnA_A_PeakID = New Global.System.Data.DataColumn("A_A_PeakID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_PeakID)
+            Me.columnA_A_PercentBreakdown = New Global.System.Data.DataColumn("A_A_PercentBreakdown", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_PercentBreakdown)
+            Me.columnA_A_PercentBreakdownLimitHigh = New Global.System.Data.DataColumn("A_A_PercentBreakdownLimitHigh", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_PercentBreakdownLimitHigh)
+            Me.columnA_A_PercentBreakdownLimitType = New Global.System.Data.DataColumn("A_A_PercentBreakdownLimitType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_PercentBreakdownLimitType)
+            Me.columnA_A_PercentDifference = New Global.System.Data.DataColumn("A_A_PercentDifference", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_PercentDifference)
+            Me.columnA_A_PercentDifferenceLimitHigh = New Global.System.Data.DataColumn("A_A_PercentDifferenceLimitHigh", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_PercentDifferenceLimitHigh)
+            Me.columnA_A_PercentDifferenceLimitLow = New Global.System.Data.DataColumn("A_A_PercentDifferenceLimitLow", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_PercentDifferenceLimitLow)
+            Me.columnA_A_PercentDifferenceLimitType = New Global.System.Data.DataColumn("A_A_PercentDifferenceLimitType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_PercentDifferenceLimitType)
+            Me.columnA_A_PercentMatch = New Global.System.Data.DataColumn("A_A_PercentMatch", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_PercentMatch)
+            Me.columnA_A_PercentRecovery = New Global.System.Data.DataColumn("A_A_PercentRecovery", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_PercentRecovery)
+            Me.columnA_A_PercentRecoveryLimitHigh = New Global.System.Data.DataColumn("A_A_PercentRecoveryLimitHigh", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_PercentRecoveryLimitHigh)
+            Me.columnA_A_PercentRecoveryLimitLow = New Global.System.Data.DataColumn("A_A_PercentRecoveryLimitLow", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_PercentRecoveryLimitLow)
+            Me.columnA_A_PercentRecoveryLimitType = New Global.System.Data.DataColumn("A_A_PercentRecoveryLimitType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_PercentRecoveryLimitType)
+            Me.columnA_A_PercentRecoveryType = New Global.System.Data.DataColumn("A_A_PercentRecoveryType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_PercentRecoveryType)
+            Me.columnA_A_PercentRSD = New Global.System.Data.DataColumn("A_A_PercentRSD", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_PercentRSD)
+            Me.columnA_A_PercentRSDLimitHigh = New Global.System.Data.DataColumn("A_A_PercentRSDLimitHigh", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_PercentRSDLimitHigh)
+            Me.columnA_A_PercentRSDLimitLow = New Global.System.Data.DataColumn("A_A_PercentRSDLimitLow", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_PercentRSDLimitLow)
+            Me.columnA_A_PercentRSDLimitType = New Global.System.Data.DataColumn("A_A_PercentRSDLimitType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_PercentRSDLimitType)
+            Me.columnA_A_QuantitationBasis = New Global.System.Data.DataColumn("A_A_QuantitationBasis", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_QuantitationBasis)
+            Me.columnA_A_QuantitationLimit = New Global.System.Data.DataColumn("A_A_QuantitationLimit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_QuantitationLimit)
+            Me.columnA_A_QuantitationLimitType = New Global.System.Data.DataColumn("A_A_QuantitationLimitType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_QuantitationLimitType)
+            Me.columnA_A_QuantitationLimitUnits = New Global.System.Data.DataColumn("A_A_QuantitationLimitUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_QuantitationLimitUnits)
+            Me.columnA_A_ReportingLimit = New Global.System.Data.DataColumn("A_A_ReportingLimit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ReportingLimit)
+            Me.columnA_A_ReportingLimitType = New Global.System.Data.DataColumn("A_A_ReportingLimitType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ReportingLimitType)
+            Me.columnA_A_ReportingLimitUnits = New Global.System.Data.DataColumn("A_A_ReportingLimitUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ReportingLimitUnits)
+            Me.columnA_A_Response = New Global.System.Data.DataColumn("A_A_Response", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_Response)
+            Me.columnA_A_ResponseLimitHigh = New Global.System.Data.DataColumn("A_A_ResponseLimitHigh", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ResponseLimitHigh)
+            Me.columnA_A_ResponseLimitLow = New Global.System.Data.DataColumn("A_A_ResponseLimitLow", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ResponseLimitLow)
+            Me.columnA_A_ResponseLimitType = New Global.System.Data.DataColumn("A_A_ResponseLimitType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ResponseLimitType)
+            Me.columnA_A_ResponseUnits = New Global.System.Data.DataColumn("A_A_ResponseUnits", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ResponseUnits)
+            Me.columnA_A_Result = New Global.System.Data.DataColumn("A_A_Result", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_Result)
+            Me.columnA_A_ResultLimitHigh = New Global.System.Data.DataColumn("A_A_ResultLimitHigh", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ResultLimitHigh)
+            Me.columnA_A_ResultLimitLow = New Global.System.Data.DataColumn("A_A_ResultLimitLow", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ResultLimitLow)
+            Me.columnA_A_ResultLimitType = New Global.System.Data.DataColumn("A_A_ResultLimitType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ResultLimitType)
+            Me.columnA_A_ResultType = New Global.System.Data.DataColumn("A_A_ResultType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ResultType)
+            Me.columnA_A_ResultUncertainty = New Global.System.Data.DataColumn("A_A_ResultUncertainty", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ResultUncertainty)
+            Me.columnA_A_ResultUncertaintyConfidenceLevel = New Global.System.Data.DataColumn("A_A_ResultUncertaintyConfidenceLevel", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ResultUncertaintyConfidenceLevel)
+            Me.columnA_A_ResultUncertaintyDetermination = New Global.System.Data.DataColumn("A_A_ResultUncertaintyDetermination", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ResultUncertaintyDetermination)
+            Me.columnA_A_ResultUncertaintyIntervalType = New Global.System.Data.DataColumn("A_A_ResultUncertaintyIntervalType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ResultUncertaintyIntervalType)
+            Me.columnA_A_ResultUncertaintyLimitHigh = New Global.System.Data.DataColumn("A_A_ResultUncertaintyLimitHigh", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ResultUncertaintyLimitHigh)
+            Me.columnA_A_ResultUncertaintyLimitLow = New Global.System.Data.DataColumn("A_A_ResultUncertaintyLimitLow", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ResultUncertaintyLimitLow)
+            Me.columnA_A_ResultUncertaintyType = New Global.System.Data.DataColumn("A_A_ResultUncertaintyType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ResultUncertaintyType)
+            Me.columnA_A_ResultUncertaintyUnits = New Global.System.Data.DataColumn("A_A_ResultUncertaintyUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ResultUncertaintyUnits)
+            Me.columnA_A_ResultUnits = New Global.System.Data.DataColumn("A_A_ResultUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_ResultUnits)
+            Me.columnA_A_RPD = New Global.System.Data.DataColumn("A_A_RPD", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_RPD)
+            Me.columnA_A_RPDLimitHigh = New Global.System.Data.DataColumn("A_A_RPDLimitHigh", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_RPDLimitHigh)
+            Me.columnA_A_RPDLimitType = New Global.System.Data.DataColumn("A_A_RPDLimitType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_RPDLimitType)
+            Me.columnA_A_RPDType = New Global.System.Data.DataColumn("A_A_RPDType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_RPDType)
+            Me.columnA_A_RRF = New Global.System.Data.DataColumn("A_A_RRF", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_RRF)
+            Me.columnA_A_RRFLimitLow = New Global.System.Data.DataColumn("A_A_RRFLimitLow", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_RRFLimitLow)
+            Me.columnA_A_RRFLimitType = New Global.System.Data.DataColumn("A_A_RRFLimitType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_RRFLimitType)
+            Me.columnA_A_StandardConcentrationUnits = New Global.System.Data.DataColumn("A_A_StandardConcentrationUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_StandardConcentrationUnits)
+            Me.columnA_A_StandardDeviation = New Global.System.Data.DataColumn("A_A_StandardDeviation", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_StandardDeviation)
+            Me.columnA_A_StandardDeviationUnits = New Global.System.Data.DataColumn("A_A_StandardDeviationUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_StandardDeviationUnits)
+            Me.columnA_A_StandardFinalAmount = New Global.System.Data.DataColumn("A_A_StandardFinalAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_StandardFinalAmount)
+            Me.columnA_A_StandardFinalAmountUnits = New Global.System.Data.DataColumn("A_A_StandardFinalAmountUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_StandardFinalAmountUnits)
+            Me.columnA_A_StandardID = New Global.System.Data.DataColumn("A_A_StandardID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_StandardID)
+            Me.columnA_A_StandardSource = New Global.System.Data.DataColumn("A_A_StandardSource", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_StandardSource)
+            Me.columnA_A_TailingFactor = New Global.System.Data.DataColumn("A_A_TailingFactor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_TailingFactor)
+            Me.columnA_A_TailingFactorLimitHigh = New Global.System.Data.DataColumn("A_A_TailingFactorLimitHigh", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_TailingFactorLimitHigh)
+            Me.columnA_A_TailingFactorLimitType = New Global.System.Data.DataColumn("A_A_TailingFactorLimitType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_TailingFactorLimitType)
+            Me.columnA_A_WeightingFactor = New Global.System.Data.DataColumn("A_A_WeightingFactor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_WeightingFactor)
+            Me.columnA_A_Peak = New Global.System.Data.DataColumn("A_A_Peak", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_A_Peak)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("PK_AnalysisAnalytes", New Global.System.Data.DataColumn() {Me.columnClientSampleID, Me.columnClientMethodID, Me.columnFiltered, Me.columnA_ClientMethodID, Me.columnA_AnalyzedDate, Me.columnA_AnalysisType, Me.columnA_A_CASRegistryNumber}, false))
+            Me.columnBottles.MaxLength = 20
+            Me.columnBottleType.MaxLength = 45
+            Me.columnClientID.MaxLength = 20
+            Me.columnClientMethodCategory.MaxLength = 20
+            Me.columnClientMethodCode.MaxLength = 20
+            Me.columnClientMethodID.AllowDBNull = false
+            Me.columnClientMethodID.MaxLength = 20
+            Me.columnClientMethodModificationDescription.MaxLength = 60
+            Me.columnClientMethodModificationID.MaxLength = 60
+            Me.columnClientMethodName.MaxLength = 255
+            Me.columnClientMethodSource.MaxLength = 60
+            Me.columnClientMethodType.MaxLength = 60
+            Me.columnClientMethodVersion.MaxLength = 60
+            Me.columnClientName.MaxLength = 20
+            Me.columnClientSampleID.AllowDBNull = false
+            Me.columnClientSampleID.MaxLength = 40
+            Me.columnComment.MaxLength = 60
+            Me.columnComposite.MaxLength = 3
+            Me.columnCoolerID.MaxLength = 30
+            Me.columnCustodyID.MaxLength = 40
+            Me.columnEquipmentBatch.MaxLength = 60
+            Me.columnFiltered.AllowDBNull = false
+            Me.columnFiltered.DefaultValue = CType("No",String)
+            Me.columnFiltered.MaxLength = 3
+            Me.columnLabContract.MaxLength = 60
+            Me.columnLabContractModificationDescription.MaxLength = 60
+            Me.columnLabContractModificationID.MaxLength = 60
+            Me.columnLabID.AllowDBNull = false
+            Me.columnLabID.MaxLength = 20
+            Me.columnLabMethodID.MaxLength = 20
+            Me.columnLabMethodName.MaxLength = 20
+            Me.columnLabName.MaxLength = 255
+            Me.columnLabReportingBatch.MaxLength = 60
+            Me.columnLabSampleID.MaxLength = 20
+            Me.columnLocationID.MaxLength = 20
+            Me.columnLocationName.MaxLength = 40
+            Me.columnMatrixID.AllowDBNull = false
+            Me.columnMatrixID.MaxLength = 30
+            Me.columnMatrixMedium.MaxLength = 20
+            Me.columnMethodBatch.MaxLength = 20
+            Me.columnMethodCategory.MaxLength = 20
+            Me.columnMethodCode.MaxLength = 20
+            Me.columnMethodID.MaxLength = 20
+            Me.columnMethodLevel.MaxLength = 20
+            Me.columnMethodModificationDescription.MaxLength = 60
+            Me.columnMethodModificationID.MaxLength = 60
+            Me.columnMethodName.MaxLength = 255
+            Me.columnMethodSource.MaxLength = 60
+            Me.columnMethodType.MaxLength = 60
+            Me.columnMethodVersion.MaxLength = 60
+            Me.columnOriginalClientSampleID.MaxLength = 40
+            Me.columnOriginalLabSampleID.MaxLength = 40
+            Me.columnPhaseAnalyzed.MaxLength = 20
+            Me.columnPreservative.MaxLength = 20
+            Me.columnProjectID.MaxLength = 20
+            Me.columnProjectName.MaxLength = 60
+            Me.columnQCCategory.MaxLength = 20
+            Me.columnQCLinkage.MaxLength = 20
+            Me.columnQCType.AllowDBNull = false
+            Me.columnQCType.MaxLength = 60
+            Me.columnQuarantine.MaxLength = 3
+            Me.columnSamplingBatch.MaxLength = 20
+            Me.columnShippingBatch.MaxLength = 20
+            Me.columnSiteID.MaxLength = 20
+            Me.columnSiteName.MaxLength = 20
+            Me.columnStorageBatch.MaxLength = 60
+            Me.columnA_AliquotAmountUnits.MaxLength = 15
+            Me.columnA_AnalysisBatch.MaxLength = 20
+            Me.columnA_AnalysisBatchEnd.MaxLength = 20
+            Me.columnA_AnalysisDuration.MaxLength = 20
+            Me.columnA_AnalysisDurationUnits.MaxLength = 15
+            Me.columnA_AnalysisGroupID.MaxLength = 60
+            Me.columnA_AnalysisType.AllowDBNull = false
+            Me.columnA_AnalysisType.MaxLength = 30
+            Me.columnA_Analyst.MaxLength = 50
+            Me.columnA_AnalyzedAmount.MaxLength = 14
+            Me.columnA_AnalyzedAmountUnits.MaxLength = 15
+            Me.columnA_AnalyzedDate.AllowDBNull = false
+            Me.columnA_BackgroundCorrection.MaxLength = 3
+            Me.columnA_BackgroundRawData.MaxLength = 3
+            Me.columnA_BackgroundType.MaxLength = 20
+            Me.columnA_BottleID.MaxLength = 30
+            Me.columnA_ClientAnalysisID.MaxLength = 60
+            Me.columnA_ClientMethodCode.MaxLength = 20
+            Me.columnA_ClientMethodID.AllowDBNull = false
+            Me.columnA_ClientMethodID.MaxLength = 20
+            Me.columnA_ClientMethodModificationDescription.MaxLength = 60
+            Me.columnA_ClientMethodModificationID.MaxLength = 60
+            Me.columnA_ClientMethodName.MaxLength = 255
+            Me.columnA_ClientMethodSource.MaxLength = 60
+            Me.columnA_ClientMethodVersion.MaxLength = 60
+            Me.columnA_Column.MaxLength = 2
+            Me.columnA_ColumnInternalDiameterUnits.MaxLength = 15
+            Me.columnA_ColumnLengthUnits.MaxLength = 15
+            Me.columnA_Comment.MaxLength = 60
+            Me.columnA_ConfirmationAnalysisID.MaxLength = 60
+            Me.columnA_CountsUncertaintyDetermination.MaxLength = 60
+            Me.columnA_CountsUncertaintyIntervalType.MaxLength = 20
+            Me.columnA_CountsUncertaintyType.MaxLength = 10
+            Me.columnA_CountsUnits.MaxLength = 20
+            Me.columnA_DetectorID.MaxLength = 60
+            Me.columnA_DetectorType.MaxLength = 60
+            Me.columnA_HeatedPurge.MaxLength = 3
+            Me.columnA_Inclusion.MaxLength = 3
+            Me.columnA_InjectionVolumeUnits.MaxLength = 15
+            Me.columnA_InstrumentID.MaxLength = 60
+            Me.columnA_InterelementCorrection.MaxLength = 20
+            Me.columnA_LabAnalysisID.AllowDBNull = false
+            Me.columnA_LabAnalysisID.MaxLength = 20
+            Me.columnA_LabFileID.MaxLength = 60
+            Me.columnA_LabID.AllowDBNull = false
+            Me.columnA_LabID.MaxLength = 20
+            Me.columnA_LabMethodID.MaxLength = 20
+            Me.columnA_LabMethodName.MaxLength = 20
+            Me.columnA_LabName.MaxLength = 255
+            Me.columnA_MethodCode.MaxLength = 20
+            Me.columnA_MethodID.MaxLength = 20
+            Me.columnA_MethodModificationDescription.MaxLength = 60
+            Me.columnA_MethodModificationID.MaxLength = 60
+            Me.columnA_MethodName.MaxLength = 255
+            Me.columnA_MethodSource.MaxLength = 60
+            Me.columnA_MethodType.MaxLength = 60
+            Me.columnA_MethodVersion.MaxLength = 60
+            Me.columnA_OriginalLabAnalysisID.MaxLength = 60
+            Me.columnA_PreparationBatch.MaxLength = 60
+            Me.columnA_ProcedureID.MaxLength = 60
+            Me.columnA_ProcedureName.MaxLength = 60
+            Me.columnA_ResultBasis.MaxLength = 10
+            Me.columnA_RunBatch.MaxLength = 10
+            Me.columnA_SampleAmountUnits.MaxLength = 15
+            Me.columnA_Temperature.MaxLength = 20
+            Me.columnA_TemperatureUnits.MaxLength = 15
+            Me.columnA_WavelengthUnits.MaxLength = 15
+            Me.columnA_A_AmountAddedUnits.MaxLength = 15
+            Me.columnA_A_AmountAddedLocation.MaxLength = 20
+            Me.columnA_A_AnalyteGroupID.MaxLength = 60
+            Me.columnA_A_AnalyteName.MaxLength = 255
+            Me.columnA_A_AnalyteNameContext.MaxLength = 60
+            Me.columnA_A_AnalyteType.AllowDBNull = false
+            Me.columnA_A_AnalyteType.MaxLength = 30
+            Me.columnA_A_CalibrationBasis.MaxLength = 10
+            Me.columnA_A_CalibrationFactorUnits.MaxLength = 15
+            Me.columnA_A_CalibrationType.MaxLength = 15
+            Me.columnA_A_CASRegistryNumber.AllowDBNull = false
+            Me.columnA_A_CASRegistryNumber.MaxLength = 15
+            Me.columnA_A_ClientAnalyteID.AllowDBNull = false
+            Me.columnA_A_ClientAnalyteID.MaxLength = 15
+            Me.columnA_A_ClientAnalyteName.MaxLength = 255
+            Me.columnA_A_Comment.MaxLength = 60
+            Me.columnA_A_CorrelationCoeffLimitType.MaxLength = 10
+            Me.columnA_A_CountsUncertaintyDetermination.MaxLength = 60
+            Me.columnA_A_CountsUncertaintyIntervalType.MaxLength = 20
+            Me.columnA_A_CountsUncertaintyType.MaxLength = 10
+            Me.columnA_A_CountsUnits.MaxLength = 20
+            Me.columnA_A_DetectionLimit.MaxLength = 20
+            Me.columnA_A_DetectionLimitType.MaxLength = 60
+            Me.columnA_A_DetectionLimitUnits.MaxLength = 15
+            Me.columnA_A_ExpectedResultUncertaintyDetermination.MaxLength = 60
+            Me.columnA_A_ExpectedResultUncertaintyIntervalType.MaxLength = 20
+            Me.columnA_A_ExpectedResultUncertaintyType.MaxLength = 10
+            Me.columnA_A_ExpectedResultUncertaintyUnits.MaxLength = 15
+            Me.columnA_A_ExpectedResultUnits.MaxLength = 15
+            Me.columnA_A_IntermediateResultLimitType.MaxLength = 10
+            Me.columnA_A_IntermediateResultUnits.MaxLength = 15
+            Me.columnA_A_LabAnalyteID.MaxLength = 15
+            Me.columnA_A_LabQualifiers.MaxLength = 20
+            Me.columnA_A_LotNumber.MaxLength = 60
+            Me.columnA_A_MassLimitType.MaxLength = 10
+            Me.columnA_A_MassUnits.MaxLength = 15
+            Me.columnA_A_MeanCalibrationFactorUnits.MaxLength = 15
+            Me.columnA_A_MeanRRFLimitType.MaxLength = 10
+            Me.columnA_A_PeakID.MaxLength = 60
+            Me.columnA_A_PercentBreakdownLimitType.MaxLength = 10
+            Me.columnA_A_PercentDifferenceLimitType.MaxLength = 10
+            Me.columnA_A_PercentRecovery.MaxLength = 14
+            Me.columnA_A_PercentRecoveryLimitHigh.MaxLength = 8
+            Me.columnA_A_PercentRecoveryLimitLow.MaxLength = 8
+            Me.columnA_A_PercentRecoveryLimitType.MaxLength = 10
+            Me.columnA_A_PercentRecoveryType.MaxLength = 14
+            Me.columnA_A_PercentRSDLimitType.MaxLength = 10
+            Me.columnA_A_QuantitationBasis.MaxLength = 20
+            Me.columnA_A_QuantitationLimit.MaxLength = 20
+            Me.columnA_A_QuantitationLimitType.MaxLength = 20
+            Me.columnA_A_QuantitationLimitUnits.MaxLength = 15
+            Me.columnA_A_ReportingLimit.MaxLength = 20
+            Me.columnA_A_ReportingLimitType.MaxLength = 20
+            Me.columnA_A_ReportingLimitUnits.MaxLength = 15
+            Me.columnA_A_ResponseLimitType.MaxLength = 10
+            Me.columnA_A_Result.MaxLength = 20
+            Me.columnA_A_ResultLimitType.MaxLength = 10
+            Me.columnA_A_ResultType.AllowDBNull = false
+            Me.columnA_A_ResultType.MaxLength = 20
+            Me.columnA_A_ResultUncertainty.MaxLength = 20
+            Me.columnA_A_ResultUncertaintyDetermination.MaxLength = 60
+            Me.columnA_A_ResultUncertaintyIntervalType.MaxLength = 20
+            Me.columnA_A_ResultUncertaintyType.MaxLength = 10
+            Me.columnA_A_ResultUncertaintyUnits.MaxLength = 15
+            Me.columnA_A_ResultUnits.MaxLength = 15
+            Me.columnA_A_RPDLimitType.MaxLength = 10
+            Me.columnA_A_RPDType.MaxLength = 14
+            Me.columnA_A_RRFLimitType.MaxLength = 10
+            Me.columnA_A_StandardConcentrationUnits.MaxLength = 15
+            Me.columnA_A_StandardDeviationUnits.MaxLength = 15
+            Me.columnA_A_StandardFinalAmountUnits.MaxLength = 15
+            Me.columnA_A_StandardID.MaxLength = 30
+            Me.columnA_A_StandardSource.MaxLength = 60
+            Me.columnA_A_TailingFactorLimitType.MaxLength = 10
+            Me.columnA_A_WeightingFactor.MaxLength = 35
+        End Sub
+        
+    End Class
+    
+End Class

@@ -1,0 +1,434 @@
+Partial Public Class SEDD
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class HandlingCharacteristicsDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnBottles = MyBase.Columns("Bottles")
+            Me.columnBottleType = MyBase.Columns("BottleType")
+            Me.columnClientID = MyBase.Columns("ClientID")
+            Me.columnClientMethodCategory = MyBase.Columns("ClientMethodCategory")
+            Me.columnClientMethodCode = MyBase.Columns("ClientMethodCode")
+            Me.columnClientMethodID = MyBase.Columns("ClientMethodID")
+            Me.columnClientMethodModificationDescription = MyBase.Columns("ClientMethodModificationDescription")
+            Me.columnClientMethodModificationID = MyBase.Columns("ClientMethodModificationID")
+            Me.columnClientMethodName = MyBase.Columns("ClientMethodName")
+            Me.columnClientMethodSource = MyBase.Columns("ClientMethodSource")
+            Me.columnClientMethodType = MyBase.Columns("ClientMethodType")
+            Me.columnClientMethodVersion = MyBase.Columns("ClientMethodVersion")
+            Me.columnClientName = MyBase.Columns("ClientName")
+            Me.columnClientSampleID = MyBase.Columns("ClientSampleID")
+            Me.columnCollectedDate = MyBase.Columns("CollectedDate")
+            Me.columnCollectedEndDate = MyBase.Columns("CollectedEndDate")
+            Me.columnComment = MyBase.Columns("Comment")
+            Me.columnComposite = MyBase.Columns("Composite")
+            Me.columnCoolerID = MyBase.Columns("CoolerID")
+            Me.columnCustodyID = MyBase.Columns("CustodyID")
+            Me.columnEquipmentBatch = MyBase.Columns("EquipmentBatch")
+            Me.columnFiltered = MyBase.Columns("Filtered")
+            Me.columnLabContract = MyBase.Columns("LabContract")
+            Me.columnLabContractModificationDescription = MyBase.Columns("LabContractModificationDescription")
+            Me.columnLabContractModificationID = MyBase.Columns("LabContractModificationID")
+            Me.columnLabID = MyBase.Columns("LabID")
+            Me.columnLabMethodID = MyBase.Columns("LabMethodID")
+            Me.columnLabMethodName = MyBase.Columns("LabMethodName")
+            Me.columnLabName = MyBase.Columns("LabName")
+            Me.columnLabReceiptDate = MyBase.Columns("LabReceiptDate")
+            Me.columnLabReportingBatch = MyBase.Columns("LabReportingBatch")
+            Me.columnLabSampleID = MyBase.Columns("LabSampleID")
+            Me.columnLocationID = MyBase.Columns("LocationID")
+            Me.columnLocationName = MyBase.Columns("LocationName")
+            Me.columnMatrixID = MyBase.Columns("MatrixID")
+            Me.columnMatrixMedium = MyBase.Columns("MatrixMedium")
+            Me.columnMethodBatch = MyBase.Columns("MethodBatch")
+            Me.columnMethodCategory = MyBase.Columns("MethodCategory")
+            Me.columnMethodCode = MyBase.Columns("MethodCode")
+            Me.columnMethodID = MyBase.Columns("MethodID")
+            Me.columnMethodLevel = MyBase.Columns("MethodLevel")
+            Me.columnMethodModificationDescription = MyBase.Columns("MethodModificationDescription")
+            Me.columnMethodModificationID = MyBase.Columns("MethodModificationID")
+            Me.columnMethodName = MyBase.Columns("MethodName")
+            Me.columnMethodSource = MyBase.Columns("MethodSource")
+            Me.columnMethodType = MyBase.Columns("MethodType")
+            Me.columnMethodVersion = MyBase.Columns("MethodVersion")
+            Me.columnOriginalClientSampleID = MyBase.Columns("OriginalClientSampleID")
+            Me.columnOriginalLabSampleID = MyBase.Columns("OriginalLabSampleID")
+            Me.columnPhaseAnalyzed = MyBase.Columns("PhaseAnalyzed")
+            Me.columnPreservative = MyBase.Columns("Preservative")
+            Me.columnProjectID = MyBase.Columns("ProjectID")
+            Me.columnProjectName = MyBase.Columns("ProjectName")
+            Me.columnQCCategory = MyBase.Columns("QCCategory")
+            Me.columnQCLinkage = MyBase.Columns("QCLinkage")
+            Me.columnQCType = MyBase.Columns("QCType")
+            Me.columnQuarantine = MyBase.Columns("Quarantine")
+            Me.columnSamplingBatch = MyBase.Columns("SamplingBatch")
+            Me.columnShippingBatch = MyBase.Columns("ShippingBatch")
+            Me.columnSiteID = MyBase.Columns("SiteID")
+            Me.columnSiteName = MyBase.Columns("SiteName")
+            Me.columnStorageBatch = MyBase.Columns("StorageBatch")
+            Me.columnH_Analyst = MyBase.Columns("H_Analyst")
+            Me.columnH_BottleID = MyBase.Columns("H_BottleID")
+            Me.columnH_ClientMethodCode = MyBase.Columns("H_ClientMethodCode")
+            Me.columnH_ClientMethodID = MyBase.Columns("H_ClientMethodID")
+            Me.columnH_ClientMethodModificationDescription = MyBase.Columns("H_ClientMethodModificationDescription")
+            Me.columnH_ClientMethodModificationID = MyBase.Columns("H_ClientMethodModificationID")
+            Me.columnH_ClientMethodName = MyBase.Columns("H_ClientMethodName")
+            Me.columnH_ClientMethodSource = MyBase.Columns("H_ClientMethodSource")
+            Me.columnH_ClientMethodVersion = MyBase.Columns("H_ClientMethodVersion")
+            Me.columnH_Comment = MyBase.Columns("H_Comment")
+            Me.columnH_HandledDate = MyBase.Columns("H_HandledDate")
+            Me.columnH_HandlingBatch = MyBase.Columns("H_HandlingBatch")
+            Me.columnH_HandlingType = MyBase.Columns("H_HandlingType")
+            Me.columnH_InitialAmount = MyBase.Columns("H_InitialAmount")
+            Me.columnH_InitialAmountUnits = MyBase.Columns("H_InitialAmountUnits")
+            Me.columnH_LabID = MyBase.Columns("H_LabID")
+            Me.columnH_LabMethodID = MyBase.Columns("H_LabMethodID")
+            Me.columnH_LabMethodName = MyBase.Columns("H_LabMethodName")
+            Me.columnH_LabName = MyBase.Columns("H_LabName")
+            Me.columnH_MethodCode = MyBase.Columns("H_MethodCode")
+            Me.columnH_MethodID = MyBase.Columns("H_MethodID")
+            Me.columnH_MethodModificationDescription = MyBase.Columns("H_MethodModificationDescription")
+            Me.columnH_MethodModificationID = MyBase.Columns("H_MethodModificationID")
+            Me.columnH_MethodName = MyBase.Columns("H_MethodName")
+            Me.columnH_MethodSource = MyBase.Columns("H_MethodSource")
+            Me.columnH_MethodVersion = MyBase.Columns("H_MethodVersion")
+            Me.columnH_ProcedureID = MyBase.Columns("H_ProcedureID")
+            Me.columnH_ProcedureName = MyBase.Columns("H_ProcedureName")
+            Me.columnH_SampleAmount = MyBase.Columns("H_SampleAmount")
+            Me.columnH_SampleAmountUnits = MyBase.Columns("H_SampleAmountUnits")
+            Me.columnH_C_CharacteristicType = MyBase.Columns("H_C_CharacteristicType")
+            Me.columnH_C_CharacteristicValue = MyBase.Columns("H_C_CharacteristicValue")
+            Me.columnH_C_CharacteristicUnits = MyBase.Columns("H_C_CharacteristicUnits")
+            Me.columnH_C_CharacteristicComment = MyBase.Columns("H_C_CharacteristicComment")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnBottles = New Global.System.Data.DataColumn("Bottles", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBottles)
+            Me.columnBottleType = New Global.System.Data.DataColumn("BottleType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBottleType)
+            Me.columnClientID = New Global.System.Data.DataColumn("ClientID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientID)
+            Me.columnClientMethodCategory = New Global.System.Data.DataColumn("ClientMethodCategory", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientMethodCategory)
+            Me.columnClientMethodCode = New Global.System.Data.DataColumn("ClientMethodCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientMethodCode)
+            Me.columnClientMethodID = New Global.System.Data.DataColumn("ClientMethodID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientMethodID)
+            Me.columnClientMethodModificationDescription = New Global.System.Data.DataColumn("ClientMethodModificationDescription", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientMethodModificationDescription)
+            Me.columnClientMethodModificationID = New Global.System.Data.DataColumn("ClientMethodModificationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientMethodModificationID)
+            Me.columnClientMethodName = New Global.System.Data.DataColumn("ClientMethodName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientMethodName)
+            Me.columnClientMethodSource = New Global.System.Data.DataColumn("ClientMethodSource", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientMethodSource)
+            Me.columnClientMethodType = New Global.System.Data.DataColumn("ClientMethodType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientMethodType)
+            Me.columnClientMethodVersion = New Global.System.Data.DataColumn("ClientMethodVersion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientMethodVersion)
+            Me.columnClientName = New Global.System.Data.DataColumn("ClientName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientName)
+            Me.columnClientSampleID = New Global.System.Data.DataColumn("ClientSampleID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientSampleID)
+            Me.columnCollectedDate = New Global.System.Data.DataColumn("CollectedDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCollectedDate)
+            Me.columnCollectedEndDate = New Global.System.Data.DataColumn("CollectedEndDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCollectedEndDate)
+            Me.columnComment = New Global.System.Data.DataColumn("Comment", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnComment)
+            Me.columnComposite = New Global.System.Data.DataColumn("Composite", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnComposite)
+            Me.columnCoolerID = New Global.System.Data.DataColumn("CoolerID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCoolerID)
+            Me.columnCustodyID = New Global.System.Data.DataColumn("CustodyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCustodyID)
+            Me.columnEquipmentBatch = New Global.System.Data.DataColumn("EquipmentBatch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEquipmentBatch)
+            Me.columnFiltered = New Global.System.Data.DataColumn("Filtered", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFiltered)
+            Me.columnLabContract = New Global.System.Data.DataColumn("LabContract", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabContract)
+            Me.columnLabContractModificationDescription = New Global.System.Data.DataColumn("LabContractModificationDescription", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabContractModificationDescription)
+            Me.columnLabContractModificationID = New Global.System.Data.DataColumn("LabContractModificationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabContractModificationID)
+            Me.columnLabID = New Global.System.Data.DataColumn("LabID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabID)
+            Me.columnLabMethodID = New Global.System.Data.DataColumn("LabMethodID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabMethodID)
+            Me.columnLabMethodName = New Global.System.Data.DataColumn("LabMethodName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabMethodName)
+            Me.columnLabName = New Global.System.Data.DataColumn("LabName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabName)
+            Me.columnLabReceiptDate = New Global.System.Data.DataColumn("LabReceiptDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabReceiptDate)
+            Me.columnLabReportingBatch = New Global.System.Data.DataColumn("LabReportingBatch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabReportingBatch)
+            Me.columnLabSampleID = New Global.System.Data.DataColumn("LabSampleID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabSampleID)
+            Me.columnLocationID = New Global.System.Data.DataColumn("LocationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocationID)
+            Me.columnLocationName = New Global.System.Data.DataColumn("LocationName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocationName)
+            Me.columnMatrixID = New Global.System.Data.DataColumn("MatrixID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMatrixID)
+            Me.columnMatrixMedium = New Global.System.Data.DataColumn("MatrixMedium", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMatrixMedium)
+            Me.columnMethodBatch = New Global.System.Data.DataColumn("MethodBatch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodBatch)
+            Me.columnMethodCategory = New Global.System.Data.DataColumn("MethodCategory", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodCategory)
+            Me.columnMethodCode = New Global.System.Data.DataColumn("MethodCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodCode)
+            Me.columnMethodID = New Global.System.Data.DataColumn("MethodID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodID)
+            Me.columnMethodLevel = New Global.System.Data.DataColumn("MethodLevel", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodLevel)
+            Me.columnMethodModificationDescription = New Global.System.Data.DataColumn("MethodModificationDescription", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodModificationDescription)
+            Me.columnMethodModificationID = New Global.System.Data.DataColumn("MethodModificationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodModificationID)
+            Me.columnMethodName = New Global.System.Data.DataColumn("MethodName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodName)
+            Me.columnMethodSource = New Global.System.Data.DataColumn("MethodSource", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodSource)
+            Me.columnMethodType = New Global.System.Data.DataColumn("MethodType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodType)
+            Me.columnMethodVersion = New Global.System.Data.DataColumn("MethodVersion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMethodVersion)
+            Me.columnOriginalClientSampleID = New Global.System.Data.DataColumn("OriginalClientSampleID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOriginalClientSampleID)
+            Me.columnOriginalLabSampleID = New Global.System.Data.DataColumn("OriginalLabSampleID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOriginalLabSampleID)
+            Me.columnPhaseAnalyzed = New Global.System.Data.DataColumn("PhaseAnalyzed", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPhaseAnalyzed)
+            Me.columnPreservative = New Global.System.Data.DataColumn("Preservative", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPreservative)
+            Me.columnProjectID = New Global.System.Data.DataColumn("ProjectID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProjectID)
+            Me.columnProjectName = New Global.System.Data.DataColumn("ProjectName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProjectName)
+            Me.columnQCCategory = New Global.System.Data.DataColumn("QCCategory", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQCCategory)
+            Me.columnQCLinkage = New Global.System.Data.DataColumn("QCLinkage", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQCLinkage)
+            Me.columnQCType = New Global.System.Data.DataColumn("QCType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQCType)
+            Me.columnQuarantine = New Global.System.Data.DataColumn("Quarantine", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQuarantine)
+            Me.columnSamplingBatch = New Global.System.Data.DataColumn("SamplingBatch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSamplingBatch)
+            Me.columnShippingBatch = New Global.System.Data.DataColumn("ShippingBatch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShippingBatch)
+            Me.columnSiteID = New Global.System.Data.DataColumn("SiteID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSiteID)
+            Me.columnSiteName = New Global.System.Data.DataColumn("SiteName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSiteName)
+            Me.columnStorageBatch = New Global.System.Data.DataColumn("StorageBatch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStorageBatch)
+            Me.columnH_Analyst = New Global.System.Data.DataColumn("H_Analyst", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_Analyst)
+            Me.columnH_BottleID = New Global.System.Data.DataColumn("H_BottleID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_BottleID)
+            Me.columnH_ClientMethodCode = New Global.System.Data.DataColumn("H_ClientMethodCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_ClientMethodCode)
+            Me.columnH_ClientMethodID = New Global.System.Data.DataColumn("H_ClientMethodID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_ClientMethodID)
+            Me.columnH_ClientMethodModificationDescription = New Global.System.Data.DataColumn("H_ClientMethodModificationDescription", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_ClientMethodModificationDescription)
+            Me.columnH_ClientMethodModificationID = New Global.System.Data.DataColumn("H_ClientMethodModificationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_ClientMethodModificationID)
+            Me.columnH_ClientMethodName = New Global.System.Data.DataColumn("H_ClientMethodName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_ClientMethodName)
+            Me.columnH_ClientMethodSource = New Global.System.Data.DataColumn("H_ClientMethodSource", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_ClientMethodSource)
+            Me.columnH_ClientMethodVersion = New Global.System.Data.DataColumn("H_ClientMethodVersion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_ClientMethodVersion)
+            Me.columnH_Comment = New Global.System.Data.DataColumn("H_Comment", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_Comment)
+            Me.columnH_HandledDate = New Global.System.Data.DataColumn("H_HandledDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_HandledDate)
+            Me.columnH_HandlingBatch = New Global.System.Data.DataColumn("H_HandlingBatch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_HandlingBatch)
+            Me.columnH_HandlingType = New Global.System.Data.DataColumn("H_HandlingType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_HandlingType)
+            Me.columnH_InitialAmount = New Global.System.Data.DataColumn("H_InitialAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_InitialAmount)
+            Me.columnH_InitialAmountUnits = New Global.System.Data.DataColumn("H_InitialAmountUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_InitialAmountUnits)
+            Me.columnH_LabID = New Global.System.Data.DataColumn("H_LabID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_LabID)
+            Me.columnH_LabMethodID = New Global.System.Data.DataColumn("H_LabMethodID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_LabMethodID)
+            Me.columnH_LabMethodName = New Global.System.Data.DataColumn("H_LabMethodName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_LabMethodName)
+            Me.columnH_LabName = New Global.System.Data.DataColumn("H_LabName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_LabName)
+            Me.columnH_MethodCode = New Global.System.Data.DataColumn("H_MethodCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_MethodCode)
+            Me.columnH_MethodID = New Global.System.Data.DataColumn("H_MethodID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_MethodID)
+            Me.columnH_MethodModificationDescription = New Global.System.Data.DataColumn("H_MethodModificationDescription", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_MethodModificationDescription)
+            Me.columnH_MethodModificationID = New Global.System.Data.DataColumn("H_MethodModificationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_MethodModificationID)
+            Me.columnH_MethodName = New Global.System.Data.DataColumn("H_MethodName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_MethodName)
+            Me.columnH_MethodSource = New Global.System.Data.DataColumn("H_MethodSource", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_MethodSource)
+            Me.columnH_MethodVersion = New Global.System.Data.DataColumn("H_MethodVersion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_MethodVersion)
+            Me.columnH_ProcedureID = New Global.System.Data.DataColumn("H_ProcedureID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_ProcedureID)
+            Me.columnH_ProcedureName = New Global.System.Data.DataColumn("H_ProcedureName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_ProcedureName)
+            Me.columnH_SampleAmount = New Global.System.Data.DataColumn("H_SampleAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_SampleAmount)
+            Me.columnH_SampleAmountUnits = New Global.System.Data.DataColumn("H_SampleAmountUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_SampleAmountUnits)
+            Me.columnH_C_CharacteristicType = New Global.System.Data.DataColumn("H_C_CharacteristicType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_C_CharacteristicType)
+            Me.columnH_C_CharacteristicValue = New Global.System.Data.DataColumn("H_C_CharacteristicValue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_C_CharacteristicValue)
+            Me.columnH_C_CharacteristicUnits = New Global.System.Data.DataColumn("H_C_CharacteristicUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_C_CharacteristicUnits)
+            Me.columnH_C_CharacteristicComment = New Global.System.Data.DataColumn("H_C_CharacteristicComment", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnH_C_CharacteristicComment)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("PK_HandlingCharacteristics", New Global.System.Data.DataColumn() {Me.columnClientSampleID, Me.columnClientMethodID, Me.columnFiltered, Me.columnH_ClientMethodID, Me.columnH_C_CharacteristicType}, false))
+            Me.columnBottles.MaxLength = 20
+            Me.columnBottleType.MaxLength = 45
+            Me.columnClientID.MaxLength = 20
+            Me.columnClientMethodCategory.MaxLength = 20
+            Me.columnClientMethodCode.MaxLength = 20
+            Me.columnClientMethodID.AllowDBNull = false
+            Me.columnClientMethodID.MaxLength = 20
+            Me.columnClientMethodModificationDescription.MaxLength = 60
+            Me.columnClientMethodModificationID.MaxLength = 60
+            Me.columnClientMethodName.MaxLength = 255
+            Me.columnClientMethodSource.MaxLength = 60
+            Me.columnClientMethodType.MaxLength = 60
+            Me.columnClientMethodVersion.MaxLength = 60
+            Me.columnClientName.MaxLength = 20
+            Me.columnClientSampleID.AllowDBNull = false
+            Me.columnClientSampleID.MaxLength = 40
+            Me.columnComment.MaxLength = 60
+            Me.columnComposite.MaxLength = 3
+            Me.columnCoolerID.MaxLength = 30
+            Me.columnCustodyID.MaxLength = 40
+            Me.columnEquipmentBatch.MaxLength = 60
+            Me.columnFiltered.AllowDBNull = false
+            Me.columnFiltered.DefaultValue = CType("No",String)
+            Me.columnFiltered.MaxLength = 3
+            Me.columnLabContract.MaxLength = 60
+            Me.columnLabContractModificationDescription.MaxLength = 60
+            Me.columnLabContractModificationID.MaxLength = 60
+            Me.columnLabID.AllowDBNull = false
+            Me.columnLabID.MaxLength = 20
+            Me.columnLabMethodID.MaxLength = 20
+            Me.columnLabMethodName.MaxLength = 20
+            Me.columnLabName.MaxLength = 255
+            Me.columnLabReportingBatch.MaxLength = 60
+            Me.columnLabSampleID.MaxLength = 20
+            Me.columnLocationID.MaxLength = 20
+            Me.columnLocationName.MaxLength = 40
+            Me.columnMatrixID.AllowDBNull = false
+            Me.columnMatrixID.MaxLength = 30
+            Me.columnMatrixMedium.MaxLength = 20
+            Me.columnMethodBatch.MaxLength = 20
+            Me.columnMethodCategory.MaxLength = 20
+            Me.columnMethodCode.MaxLength = 20
+            Me.columnMethodID.MaxLength = 20
+            Me.columnMethodLevel.MaxLength = 20
+            Me.columnMethodModificationDescription.MaxLength = 60
+            Me.columnMethodModificationID.MaxLength = 60
+            Me.columnMethodName.MaxLength = 255
+            Me.columnMethodSource.MaxLength = 60
+            Me.columnMethodType.MaxLength = 60
+            Me.columnMethodVersion.MaxLength = 60
+            Me.columnOriginalClientSampleID.MaxLength = 40
+            Me.columnOriginalLabSampleID.MaxLength = 40
+            Me.columnPhaseAnalyzed.MaxLength = 20
+            Me.columnPreservative.MaxLength = 20
+            Me.columnProjectID.MaxLength = 20
+            Me.columnProjectName.MaxLength = 60
+            Me.columnQCCategory.MaxLength = 20
+            Me.columnQCLinkage.MaxLength = 20
+            Me.columnQCType.AllowDBNull = false
+            Me.columnQCType.MaxLength = 60
+            Me.columnQuarantine.MaxLength = 3
+            Me.columnSamplingBatch.MaxLength = 20
+            Me.columnShippingBatch.MaxLength = 20
+            Me.columnSiteID.MaxLength = 20
+            Me.columnSiteName.MaxLength = 20
+            Me.columnStorageBatch.MaxLength = 60
+            Me.columnH_Analyst.MaxLength = 50
+            Me.columnH_BottleID.MaxLength = 30
+            Me.columnH_ClientMethodCode.MaxLength = 20
+            Me.columnH_ClientMethodID.AllowDBNull = false
+            Me.columnH_ClientMethodID.MaxLength = 20
+            Me.columnH_ClientMethodModificationDescription.MaxLength = 60
+            Me.columnH_ClientMethodModificationID.MaxLength = 60
+            Me.columnH_ClientMethodName.MaxLength = 255
+            Me.columnH_ClientMethodSource.MaxLength = 60
+            Me.columnH_ClientMethodVersion.MaxLength = 60
+            Me.columnH_Comment.MaxLength = 60
+            Me.columnH_HandlingBatch.MaxLength = 20
+            Me.columnH_HandlingType.MaxLength = 15
+            Me.columnH_InitialAmountUnits.MaxLength = 15
+            Me.columnH_LabID.AllowDBNull = false
+            Me.columnH_LabID.MaxLength = 20
+            Me.columnH_LabMethodID.MaxLength = 20
+            Me.columnH_LabMethodName.MaxLength = 20
+            Me.columnH_LabName.MaxLength = 255
+            Me.columnH_MethodCode.MaxLength = 20
+            Me.columnH_MethodID.MaxLength = 20
+            Me.columnH_MethodModificationDescription.MaxLength = 60
+            Me.columnH_MethodModificationID.MaxLength = 60
+            Me.columnH_MethodName.MaxLength = 255
+            Me.columnH_MethodSource.MaxLength = 60
+            Me.columnH_MethodVersion.MaxLength = 60
+            Me.columnH_ProcedureID.MaxLength = 60
+            Me.columnH_ProcedureName.MaxLength = 60
+            Me.columnH_SampleAmountUnits.MaxLength = 15
+            Me.columnH_C_CharacteristicType.AllowDBNull = false
+            Me.columnH_C_CharacteristicType.MaxLength = 20
+            Me.columnH_C_CharacteristicValue.MaxLength = 20
+            Me.columnH_C_CharacteristicUnits.MaxLength = 15
+            Me.columnH_C_CharacteristicComment.MaxLength = 255
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function NewHandlingCharacteristicsRow() As HandlingCharacteristicsRow
+            Return CType(Me.NewRow,HandlingCharacteristicsRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New HandlingCharacteristicsRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(HandlingCharacteristicsRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent HandlingCharacteristicsRowChanged(Me, New HandlingCharacteristicsRowChangeEvent(CType(e.Row,HandlingCharacteristicsRow), e.Action))
+        End Sub
+        
+    End Class
+    
+End Class

@@ -1,0 +1,786 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class SEDD
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class HandlingCharacteristicsDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event HandlingCharacteristicsRowChanging As HandlingCharacteristicsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event HandlingCharacteristicsRowDeleting As HandlingCharacteristicsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event HandlingCharacteristicsRowDeleted As HandlingCharacteristicsRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.HandlingCharacteristicsRowChangingEvent) Is Nothing) Then
+                RaiseEvent HandlingCharacteristicsRowChanging(Me, New HandlingCharacteristicsRowChangeEvent(CType(e.Row,HandlingCharacteristicsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.HandlingCharacteristicsRowDeletedEvent) Is Nothing) Then
+                RaiseEvent HandlingCharacteristicsRowDeleted(Me, New HandlingCharacteristicsRowChangeEvent(CType(e.Row,HandlingCharacteristicsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.HandlingCharacteristicsRowDeletingEvent) Is Nothing) Then
+                RaiseEvent HandlingCharacteristicsRowDeleting(Me, New HandlingCharacteristicsRowChangeEvent(CType(e.Row,HandlingCharacteristicsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub RemoveHandlingCharacteristicsRow(ByVal row As HandlingCharacteristicsRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As SEDD = New SEDD()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "HandlingCharacteristicsDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class AnalysisGroupAnalytesDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnBottles As Global.System.Data.DataColumn
+        
+        Private columnBottleType As Global.System.Data.DataColumn
+        
+        Private columnClientID As Global.System.Data.DataColumn
+        
+        Private columnClientMethodCategory As Global.System.Data.DataColumn
+        
+        Private columnClientMethodCode As Global.System.Data.DataColumn
+        
+        Private columnClientMethodID As Global.System.Data.DataColumn
+        
+        Private columnClientMethodModificationDescription As Global.System.Data.DataColumn
+        
+        Private columnClientMethodModificationID As Global.System.Data.DataColumn
+        
+        Private columnClientMethodName As Global.System.Data.DataColumn
+        
+        Private columnClientMethodSource As Global.System.Data.DataColumn
+        
+        Private columnClientMethodType As Global.System.Data.DataColumn
+        
+        Private columnClientMethodVersion As Global.System.Data.DataColumn
+        
+        Private columnClientName As Global.System.Data.DataColumn
+        
+        Private columnClientSampleID As Global.System.Data.DataColumn
+        
+        Private columnCollectedDate As Global.System.Data.DataColumn
+        
+        Private columnCollectedEndDate As Global.System.Data.DataColumn
+        
+        Private columnComment As Global.System.Data.DataColumn
+        
+        Private columnComposite As Global.System.Data.DataColumn
+        
+        Private columnCoolerID As Global.System.Data.DataColumn
+        
+        Private columnCustodyID As Global.System.Data.DataColumn
+        
+        Private columnEquipmentBatch As Global.System.Data.DataColumn
+        
+        Private columnFiltered As Global.System.Data.DataColumn
+        
+        Private columnLabContract As Global.System.Data.DataColumn
+        
+        Private columnLabContractModificationDescription As Global.System.Data.DataColumn
+        
+        Private columnLabContractModificationID As Global.System.Data.DataColumn
+        
+        Private columnLabID As Global.System.Data.DataColumn
+        
+        Private columnLabMethodID As Global.System.Data.DataColumn
+        
+        Private columnLabMethodName As Global.System.Data.DataColumn
+        
+        Private columnLabName As Global.System.Data.DataColumn
+        
+        Private columnLabReceiptDate As Global.System.Data.DataColumn
+        
+        Private columnLabReportingBatch As Global.System.Data.DataColumn
+        
+        Private columnLabSampleID As Global.System.Data.DataColumn
+        
+        Private columnLocationID As Global.System.Data.DataColumn
+        
+        Private columnLocationName As Global.System.Data.DataColumn
+        
+        Private columnMatrixID As Global.System.Data.DataColumn
+        
+        Private columnMatrixMedium As Global.System.Data.DataColumn
+        
+        Private columnMethodBatch As Global.System.Data.DataColumn
+        
+        Private columnMethodCategory As Global.System.Data.DataColumn
+        
+        Private columnMethodCode As Global.System.Data.DataColumn
+        
+        Private columnMethodID As Global.System.Data.DataColumn
+        
+        Private columnMethodLevel As Global.System.Data.DataColumn
+        
+        Private columnMethodModificationDescription As Global.System.Data.DataColumn
+        
+        Private columnMethodModificationID As Global.System.Data.DataColumn
+        
+        Private columnMethodName As Global.System.Data.DataColumn
+        
+        Private columnMethodSource As Global.System.Data.DataColumn
+        
+        Private columnMethodType As Global.System.Data.DataColumn
+        
+        Private columnMethodVersion As Global.System.Data.DataColumn
+        
+        Private columnOriginalClientSampleID As Global.System.Data.DataColumn
+        
+        Private columnOriginalLabSampleID As Global.System.Data.DataColumn
+        
+        Private columnPhaseAnalyzed As Global.System.Data.DataColumn
+        
+        Private columnPreservative As Global.System.Data.DataColumn
+        
+        Private columnProjectID As Global.System.Data.DataColumn
+        
+        Private columnProjectName As Global.System.Data.DataColumn
+        
+        Private columnQCCategory As Global.System.Data.DataColumn
+        
+        Private columnQCLinkage As Global.System.Data.DataColumn
+        
+        Private columnQCType As Global.System.Data.DataColumn
+        
+        Private columnQuarantine As Global.System.Data.DataColumn
+        
+        Private columnSamplingBatch As Global.System.Data.DataColumn
+        
+        Private columnShippingBatch As Global.System.Data.DataColumn
+        
+        Private columnSiteID As Global.System.Data.DataColumn
+        
+        Private columnSiteName As Global.System.Data.DataColumn
+        
+        Private columnStorageBatch As Global.System.Data.DataColumn
+        
+        Private columnAG_AnalysisGroupID As Global.System.Data.DataColumn
+        
+        Private columnAG_AnalysisType As Global.System.Data.DataColumn
+        
+        Private columnAG_Comment As Global.System.Data.DataColumn
+        
+        Private columnAG_A_AmountAdded As Global.System.Data.DataColumn
+        
+        Private columnAG_A_AmountAddedUnits As Global.System.Data.DataColumn
+        
+        Private columnAG_A_AmountAddedLocation As Global.System.Data.DataColumn
+        
+        Private columnAG_A_AnalyteGroupID As Global.System.Data.DataColumn
+        
+        Private columnAG_A_AnalyteName As Global.System.Data.DataColumn
+        
+        Private columnAG_A_AnalyteNameContext As Global.System.Data.DataColumn
+        
+        Private columnAG_A_AnalyteType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_BiasErrorRatio As Global.System.Data.DataColumn
+        
+        Private columnAG_A_CalibrationBasis As Global.System.Data.DataColumn
+        
+        Private columnAG_A_CalibrationFactor As Global.System.Data.DataColumn
+        
+        Private columnAG_A_CalibrationFactorUnits As Global.System.Data.DataColumn
+        
+        Private columnAG_A_CalibrationType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_CASRegistryNumber As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ClientAnalyteID As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ClientAnalyteName As Global.System.Data.DataColumn
+        
+        Private columnAG_A_Coeffa0 As Global.System.Data.DataColumn
+        
+        Private columnAG_A_Coeffa1 As Global.System.Data.DataColumn
+        
+        Private columnAG_A_Coeffa2 As Global.System.Data.DataColumn
+        
+        Private columnAG_A_Coeffa3 As Global.System.Data.DataColumn
+        
+        Private columnAG_A_CoeffOfDetermination As Global.System.Data.DataColumn
+        
+        Private columnAG_A_CoeffOfDeterminationLimitLow As Global.System.Data.DataColumn
+        
+        Private columnAG_A_CoeffOfDeterminationLimitType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_Comment As Global.System.Data.DataColumn
+        
+        Private columnAG_A_CorrelationCoeff As Global.System.Data.DataColumn
+        
+        Private columnAG_A_CorrelationCoeffLimitLow As Global.System.Data.DataColumn
+        
+        Private columnAG_A_CorrelationCoeffLimitType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_Counts As Global.System.Data.DataColumn
+        
+        Private columnAG_A_CountsUncertainty As Global.System.Data.DataColumn
+        
+        Private columnAG_A_CountsUncertaintyConfidenceLevel As Global.System.Data.DataColumn
+        
+        Private columnAG_A_CountsUncertaintyDetermination As Global.System.Data.DataColumn
+        
+        Private columnAG_A_CountsUncertaintyIntervalType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_CountsUncertaintyLimitHigh As Global.System.Data.DataColumn
+        
+        Private columnAG_A_CountsUncertaintyLimitLow As Global.System.Data.DataColumn
+        
+        Private columnAG_A_CountsUncertaintyType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_CountsUnits As Global.System.Data.DataColumn
+        
+        Private columnAG_A_DetectionLimit As Global.System.Data.DataColumn
+        
+        Private columnAG_A_DetectionLimitType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_DetectionLimitUnits As Global.System.Data.DataColumn
+        
+        Private columnAG_A_DifferenceErrorRatio As Global.System.Data.DataColumn
+        
+        Private columnAG_A_Efficiency As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ExpectedResult As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ExpectedResultUncertainty As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ExpectedResultUncertaintyConfidenceLevel As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ExpectedResultUncertaintyDetermination As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ExpectedResultUncertaintyIntervalType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ExpectedResultUncertaintyLimitHigh As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ExpectedResultUncertaintyLimitLow As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ExpectedResultUncertaintyType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ExpectedResultUncertaintyUnits As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ExpectedResultUnits As Global.System.Data.DataColumn
+        
+        Private columnAG_A_Inclusion As Global.System.Data.DataColumn
+        
+        Private columnAG_A_IntermediateResult As Global.System.Data.DataColumn
+        
+        Private columnAG_A_IntermediateResultLimitHigh As Global.System.Data.DataColumn
+        
+        Private columnAG_A_IntermediateResultLimitLow As Global.System.Data.DataColumn
+        
+        Private columnAG_A_IntermediateResultLimitType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_IntermediateResultUnits As Global.System.Data.DataColumn
+        
+        Private columnAG_A_LabAnalyteID As Global.System.Data.DataColumn
+        
+        Private columnAG_A_LabQualifiers As Global.System.Data.DataColumn
+        
+        Private columnAG_A_LotNumber As Global.System.Data.DataColumn
+        
+        Private columnAG_A_Mass As Global.System.Data.DataColumn
+        
+        Private columnAG_A_MassLimitHigh As Global.System.Data.DataColumn
+        
+        Private columnAG_A_MassLimitLow As Global.System.Data.DataColumn
+        
+        Private columnAG_A_MassLimitType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_MassUnits As Global.System.Data.DataColumn
+        
+        Private columnAG_A_MeanCalibrationFactor As Global.System.Data.DataColumn
+        
+        Private columnAG_A_MeanCalibrationFactorUnits As Global.System.Data.DataColumn
+        
+        Private columnAG_A_MeanRRF As Global.System.Data.DataColumn
+        
+        Private columnAG_A_MeanRRFLimitLow As Global.System.Data.DataColumn
+        
+        Private columnAG_A_MeanRRFLimitType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_PeakID As Global.System.Data.DataColumn
+        
+        Private columnAG_A_PercentBreakdown As Global.System.Data.DataColumn
+        
+        Private columnAG_A_PercentBreakdownLimitHigh As Global.System.Data.DataColumn
+        
+        Private columnAG_A_PercentBreakdownLimitType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_PercentDifference As Global.System.Data.DataColumn
+        
+        Private columnAG_A_PercentDifferenceLimitHigh As Global.System.Data.DataColumn
+        
+        Private columnAG_A_PercentDifferenceLimitLow As Global.System.Data.DataColumn
+        
+        Private columnAG_A_PercentDifferenceLimitType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_PercentMatch As Global.System.Data.DataColumn
+        
+        Private columnAG_A_PercentRecovery As Global.System.Data.DataColumn
+        
+        Private columnAG_A_PercentRecoveryLimitHigh As Global.System.Data.DataColumn
+        
+        Private columnAG_A_PercentRecoveryLimitLow As Global.System.Data.DataColumn
+        
+        Private columnAG_A_PercentRecoveryLimitType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_PercentRecoveryType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_PercentRSD As Global.System.Data.DataColumn
+        
+        Private columnAG_A_PercentRSDLimitHigh As Global.System.Data.DataColumn
+        
+        Private columnAG_A_PercentRSDLimitLow As Global.System.Data.DataColumn
+        
+        Private columnAG_A_PercentRSDLimitType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_QuantitationBasis As Global.System.Data.DataColumn
+        
+        Private columnAG_A_QuantitationLimit As Global.System.Data.DataColumn
+        
+        Private columnAG_A_QuantitationLimitType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_QuantitationLimitUnits As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ReportingLimit As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ReportingLimitType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ReportingLimitUnits As Global.System.Data.DataColumn
+        
+        Private columnAG_A_Response As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ResponseLimitHigh As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ResponseLimitLow As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ResponseLimitType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ResponseUnits As Global.System.Data.DataColumn
+        
+        Private columnAG_A_Result As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ResultLimitHigh As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ResultLimitLow As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ResultLimitType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ResultType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ResultUncertainty As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ResultUncertaintyConfidenceLevel As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ResultUncertaintyDetermination As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ResultUncertaintyIntervalType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ResultUncertaintyLimitHigh As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ResultUncertaintyLimitLow As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ResultUncertaintyType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ResultUncertaintyUnits As Global.System.Data.DataColumn
+        
+        Private columnAG_A_ResultUnits As Global.System.Data.DataColumn
+        
+        Private columnAG_A_RPD As Global.System.Data.DataColumn
+        
+        Private columnAG_A_RPDLimitHigh As Global.System.Data.DataColumn
+        
+        Private columnAG_A_RPDLimitType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_RPDType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_RRF As Global.System.Data.DataColumn
+        
+        Private columnAG_A_RRFLimitLow As Global.System.Data.DataColumn
+        
+        Private columnAG_A_RRFLimitType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_StandardConcentration As Global.System.Data.DataColumn
+        
+        Private columnAG_A_StandardConcentrationUnits As Global.System.Data.DataColumn
+        
+        Private columnAG_A_StandardDeviation As Global.System.Data.DataColumn
+        
+        Private columnAG_A_StandardDeviationUnits As Global.System.Data.DataColumn
+        
+        Private columnAG_A_StandardFinalAmount As Global.System.Data.DataColumn
+        
+        Private columnAG_A_StandardFinalAmountUnits As Global.System.Data.DataColumn
+        
+        Private columnAG_A_StandardID As Global.System.Data.DataColumn
+        
+        Private columnAG_A_StandardSource As Global.System.Data.DataColumn
+        
+        Private columnAG_A_TailingFactor As Global.System.Data.DataColumn
+        
+        Private columnAG_A_TailingFactorLimitHigh As Global.System.Data.DataColumn
+        
+        Private columnAG_A_TailingFactorLimitType As Global.System.Data.DataColumn
+        
+        Private columnAG_A_Wavelength As Global.System.Data.DataColumn
+        
+        Private columnAG_A_WavelengthUnits As Global.System.Data.DataColumn
+        
+        Private columnAG_A_WeightingFactor As Global.System.Data.DataColumn
+        
+        Private columnAG_A_Peak As Global.System.Data.DataColumn
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event AnalysisGroupAnalytesRowChanging As AnalysisGroupAnalytesRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event AnalysisGroupAnalytesRowChanged As AnalysisGroupAnalytesRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event AnalysisGroupAnalytesRowDeleting As AnalysisGroupAnalytesRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event AnalysisGroupAnalytesRowDeleted As AnalysisGroupAnalytesRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "AnalysisGroupAnalytes"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property BottlesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBottles
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property BottleTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBottleType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ClientIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ClientMethodCategoryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientMethodCategory
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ClientMethodCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientMethodCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ClientMethodIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientMethodID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ClientMethodModificationDescriptionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientMethodModificationDescription
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ClientMethodModificationIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientMethodModificationID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ClientMethodNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientMethodName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ClientMethodSourceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientMethodSource
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ClientMethodTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientMethodType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ClientMethodVersionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientMethodVersion
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ClientNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ClientSampleIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientSampleID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CollectedDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCollectedDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CollectedEndDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCollectedEndDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CommentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CompositeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComposite
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CoolerIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCoolerID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CustodyIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustodyID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property EquipmentBatchColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEquipmentBatch
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FilteredColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFiltered
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LabContractColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLabContract
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LabContractModificationDescriptionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLabContractModificationDescription
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LabContractModificationIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLabContractModificationID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LabIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLabID
+            End Get
+        End Property
+        
+    End Class
+    
+End Class
