@@ -5,6 +5,919 @@ Partial Public Class SEDD
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
+        Private columnBottles As Global.System.Data.DataColumn
+        
+        Private columnBottleType As Global.System.Data.DataColumn
+        
+        Private columnClientID As Global.System.Data.DataColumn
+        
+        Private columnClientMethodCategory As Global.System.Data.DataColumn
+        
+        Private columnClientMethodCode As Global.System.Data.DataColumn
+        
+        Private columnClientMethodID As Global.System.Data.DataColumn
+        
+        Private columnClientMethodModificationDescription As Global.System.Data.DataColumn
+        
+        Private columnClientMethodModificationID As Global.System.Data.DataColumn
+        
+        Private columnClientMethodName As Global.System.Data.DataColumn
+        
+        Private columnClientMethodSource As Global.System.Data.DataColumn
+        
+        Private columnClientMethodType As Global.System.Data.DataColumn
+        
+        Private columnClientMethodVersion As Global.System.Data.DataColumn
+        
+        Private columnClientName As Global.System.Data.DataColumn
+        
+        Private columnClientSampleID As Global.System.Data.DataColumn
+        
+        Private columnCollectedDate As Global.System.Data.DataColumn
+        
+        Private columnCollectedEndDate As Global.System.Data.DataColumn
+        
+        Private columnComment As Global.System.Data.DataColumn
+        
+        Private columnComposite As Global.System.Data.DataColumn
+        
+        Private columnCoolerID As Global.System.Data.DataColumn
+        
+        Private columnCustodyID As Global.System.Data.DataColumn
+        
+        Private columnEquipmentBatch As Global.System.Data.DataColumn
+        
+        Private columnFiltered As Global.System.Data.DataColumn
+        
+        Private columnLabContract As Global.System.Data.DataColumn
+        
+        Private columnLabContractModificationDescription As Global.System.Data.DataColumn
+        
+        Private columnLabContractModificationID As Global.System.Data.DataColumn
+        
+        Private columnLabID As Global.System.Data.DataColumn
+        
+        Private columnLabMethodID As Global.System.Data.DataColumn
+        
+        Private columnLabMethodName As Global.System.Data.DataColumn
+        
+        Private columnLabName As Global.System.Data.DataColumn
+        
+        Private columnLabReceiptDate As Global.System.Data.DataColumn
+        
+        Private columnLabReportingBatch As Global.System.Data.DataColumn
+        
+        Private columnLabSampleID As Global.System.Data.DataColumn
+        
+        Private columnLocationID As Global.System.Data.DataColumn
+        
+        Private columnLocationName As Global.System.Data.DataColumn
+        
+        Private columnMatrixID As Global.System.Data.DataColumn
+        
+        Private columnMatrixMedium As Global.System.Data.DataColumn
+        
+        Private columnMethodBatch As Global.System.Data.DataColumn
+        
+        Private columnMethodCategory As Global.System.Data.DataColumn
+        
+        Private columnMethodCode As Global.System.Data.DataColumn
+        
+        Private columnMethodID As Global.System.Data.DataColumn
+        
+        Private columnMethodLevel As Global.System.Data.DataColumn
+        
+        Private columnMethodModificationDescription As Global.System.Data.DataColumn
+        
+        Private columnMethodModificationID As Global.System.Data.DataColumn
+        
+        Private columnMethodName As Global.System.Data.DataColumn
+        
+        Private columnMethodSource As Global.System.Data.DataColumn
+        
+        Private columnMethodType As Global.System.Data.DataColumn
+        
+        Private columnMethodVersion As Global.System.Data.DataColumn
+        
+        Private columnOriginalClientSampleID As Global.System.Data.DataColumn
+        
+        Private columnOriginalLabSampleID As Global.System.Data.DataColumn
+        
+        Private columnPhaseAnalyzed As Global.System.Data.DataColumn
+        
+        Private columnPreservative As Global.System.Data.DataColumn
+        
+        Private columnProjectID As Global.System.Data.DataColumn
+        
+        Private columnProjectName As Global.System.Data.DataColumn
+        
+        Private columnQCCategory As Global.System.Data.DataColumn
+        
+        Private columnQCLinkage As Global.System.Data.DataColumn
+        
+        Private columnQCType As Global.System.Data.DataColumn
+        
+        Private columnQuarantine As Global.System.Data.DataColumn
+        
+        Private columnSamplingBatch As Global.System.Data.DataColumn
+        
+        Private columnShippingBatch As Global.System.Data.DataColumn
+        
+        Private columnSiteID As Global.System.Data.DataColumn
+        
+        Private columnSiteName As Global.System.Data.DataColumn
+        
+        Private columnStorageBatch As Global.System.Data.DataColumn
+        
+        Private columnH_Analyst As Global.System.Data.DataColumn
+        
+        Private columnH_BottleID As Global.System.Data.DataColumn
+        
+        Private columnH_ClientMethodCode As Global.System.Data.DataColumn
+        
+        Private columnH_ClientMethodID As Global.System.Data.DataColumn
+        
+        Private columnH_ClientMethodModificationDescription As Global.System.Data.DataColumn
+        
+        Private columnH_ClientMethodModificationID As Global.System.Data.DataColumn
+        
+        Private columnH_ClientMethodName As Global.System.Data.DataColumn
+        
+        Private columnH_ClientMethodSource As Global.System.Data.DataColumn
+        
+        Private columnH_ClientMethodVersion As Global.System.Data.DataColumn
+        
+        Private columnH_Comment As Global.System.Data.DataColumn
+        
+        Private columnH_HandledDate As Global.System.Data.DataColumn
+        
+        Private columnH_HandlingBatch As Global.System.Data.DataColumn
+        
+        Private columnH_HandlingType As Global.System.Data.DataColumn
+        
+        Private columnH_InitialAmount As Global.System.Data.DataColumn
+        
+        Private columnH_InitialAmountUnits As Global.System.Data.DataColumn
+        
+        Private columnH_LabID As Global.System.Data.DataColumn
+        
+        Private columnH_LabMethodID As Global.System.Data.DataColumn
+        
+        Private columnH_LabMethodName As Global.System.Data.DataColumn
+        
+        Private columnH_LabName As Global.System.Data.DataColumn
+        
+        Private columnH_MethodCode As Global.System.Data.DataColumn
+        
+        Private columnH_MethodID As Global.System.Data.DataColumn
+        
+        Private columnH_MethodModificationDescription As Global.System.Data.DataColumn
+        
+        Private columnH_MethodModificationID As Global.System.Data.DataColumn
+        
+        Private columnH_MethodName As Global.System.Data.DataColumn
+        
+        Private columnH_MethodSource As Global.System.Data.DataColumn
+        
+        Private columnH_MethodVersion As Global.System.Data.DataColumn
+        
+        Private columnH_ProcedureID As Global.System.Data.DataColumn
+        
+        Private columnH_ProcedureName As Global.System.Data.DataColumn
+        
+        Private columnH_SampleAmount As Global.System.Data.DataColumn
+        
+        Private columnH_SampleAmountUnits As Global.System.Data.DataColumn
+        
+        Private columnH_C_CharacteristicType As Global.System.Data.DataColumn
+        
+        Private columnH_C_CharacteristicValue As Global.System.Data.DataColumn
+        
+        Private columnH_C_CharacteristicUnits As Global.System.Data.DataColumn
+        
+        Private columnH_C_CharacteristicComment As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "HandlingCharacteristics"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ClientMethodTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientMethodType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ClientMethodVersionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientMethodVersion
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ClientNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ClientSampleIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientSampleID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CollectedDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCollectedDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CollectedEndDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCollectedEndDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CommentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CompositeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComposite
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CoolerIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCoolerID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CustodyIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustodyID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property EquipmentBatchColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEquipmentBatch
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FilteredColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFiltered
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LabContractColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLabContract
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LabContractModificationDescriptionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLabContractModificationDescription
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LabContractModificationIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLabContractModificationID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LabIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLabID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LabMethodIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLabMethodID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LabMethodNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLabMethodName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LabNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLabName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LabReceiptDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLabReceiptDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LabReportingBatchColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLabReportingBatch
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LabSampleIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLabSampleID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LocationIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLocationID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LocationNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLocationName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MatrixIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMatrixID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MatrixMediumColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMatrixMedium
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MethodBatchColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMethodBatch
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MethodCategoryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMethodCategory
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MethodCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMethodCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MethodIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMethodID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MethodLevelColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMethodLevel
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MethodModificationDescriptionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMethodModificationDescription
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MethodModificationIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMethodModificationID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MethodNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMethodName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MethodSourceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMethodSource
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MethodTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMethodType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MethodVersionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMethodVersion
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OriginalClientSampleIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOriginalClientSampleID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OriginalLabSampleIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOriginalLabSampleID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PhaseAnalyzedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPhaseAnalyzed
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PreservativeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPreservative
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ProjectIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProjectID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ProjectNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProjectName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property QCCategoryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQCCategory
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property QCLinkageColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQCLinkage
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property QCTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQCType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property QuarantineColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQuarantine
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SamplingBatchColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSamplingBatch
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ShippingBatchColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShippingBatch
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SiteIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSiteID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SiteNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSiteName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property StorageBatchColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStorageBatch
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_AnalystColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_Analyst
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_BottleIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_BottleID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_ClientMethodCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_ClientMethodCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_ClientMethodIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_ClientMethodID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_ClientMethodModificationDescriptionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_ClientMethodModificationDescription
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_ClientMethodModificationIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_ClientMethodModificationID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_ClientMethodNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_ClientMethodName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_ClientMethodSourceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_ClientMethodSource
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_ClientMethodVersionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_ClientMethodVersion
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_CommentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_Comment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_HandledDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_HandledDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_HandlingBatchColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_HandlingBatch
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_HandlingTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_HandlingType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_InitialAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_InitialAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_InitialAmountUnitsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_InitialAmountUnits
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_LabIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_LabID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_LabMethodIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_LabMethodID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_LabMethodNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_LabMethodName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_LabNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_LabName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_MethodCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_MethodCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_MethodIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_MethodID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_MethodModificationDescriptionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_MethodModificationDescription
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_MethodModificationIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_MethodModificationID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_MethodNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_MethodName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_MethodSourceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_MethodSource
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_MethodVersionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_MethodVersion
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_ProcedureIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_ProcedureID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_ProcedureNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_ProcedureName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_SampleAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_SampleAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_SampleAmountUnitsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_SampleAmountUnits
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_C_CharacteristicValueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_C_CharacteristicValue
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_C_CharacteristicUnitsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_C_CharacteristicUnits
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property H_C_CharacteristicCommentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnH_C_CharacteristicComment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()

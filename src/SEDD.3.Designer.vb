@@ -517,4 +517,20 @@ Partial Public Class SEDD
         End Function
     End Class
     
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class ContactInformationRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableContactInformation As ContactInformationDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableContactInformation = CType(Me.Table,ContactInformationDataTable)
+        End Sub
+    End Class
+    
 End Class

@@ -654,7 +654,7 @@ Partial Public Class SEDDHandler
         ' Evaluating each branch on its own gives a fixed priority order. A single XPath union
         ' would instead return its first node in document order.
         Dim xPaths = column.XmlXPath.Split("|"c)
-        For Each xPath In xPaths
+        For Each xPath As String In xPaths
             Dim colNode = parentNode.SelectSingleNode(xPath)
             If Not colNode Is Nothing AndAlso colNode.InnerText.Trim.Length > 0 Then
                 Return colNode.InnerText
