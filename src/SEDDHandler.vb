@@ -96,6 +96,7 @@ Partial Public Class SEDDHandler
         _methodIsm012_SampleTypes.Add("duplicate")
         _methodIsm012_SampleTypes.Add("laboratory_control_sample")
         _methodIsm012_SampleTypes.Add("method_blank")
+        _methodIsm012_SampleTypes.Add("post_digestion_spike")
         _methodIsm012_SampleTypes.Add("serial_dilution")
         _methodIsm012_SampleTypes.Add("non-client_sample")
 
