@@ -545,7 +545,7 @@ Partial Public Class SEDDHandler
             If .IsNull("A_HeatedPurge") AndAlso Not .IsNull(prefix & "ClientMethodID") AndAlso Not .IsNull("QCType") Then
                 Dim qcType As String = .Item("QCType").ToString.ToLower
                 Dim method As String = .Item(prefix & "ClientMethodID").ToString.ToUpper
-                If method = METHOD_ISM012 Then
+                If method = METHOD_8260B Then
                     If _method8260b_SampleTypes.Contains(qcType) Then
                         AddError(e.Row, .Table.Columns("A_HeatedPurge"), 66)
                     Else
