@@ -420,7 +420,7 @@ Partial Public Class SEDDHandler
     End Sub
 
     ''' <summary>
-    ''' For the QC categories duplicate, serial_duplicate, spike and spike_duplicate, exactly one of
+    ''' For the QC categories duplicate, serial_dilution, spike and spike_duplicate, exactly one of
     ''' OriginalClientSampleID and OriginalLabSampleID must be set. When neither or both are
     ''' present, the error is added on OriginalClientSampleID. Example: category "Spike" with both
     ''' IDs present adds the error, while the same row with only the lab ID removes it.
@@ -433,7 +433,7 @@ Partial Public Class SEDDHandler
             ' "Spike_Duplicate" are treated the same as their lower-case forms.
             Dim qcCategory As String = r("QCCategory").ToString().ToLower()
 
-            If qcCategory = "duplicate" OrElse qcCategory = "serial_duplicate" OrElse qcCategory = "spike" OrElse qcCategory = "spike_duplicate" Then
+            If qcCategory = "duplicate" OrElse qcCategory = "serial_dilution" OrElse qcCategory = "spike" OrElse qcCategory = "spike_duplicate" Then
                 If r.IsNull("OriginalClientSampleID") AndAlso r.IsNull("OriginalLabSampleID") Then
                     AddError(e.Row, r.Table.Columns("OriginalClientSampleID"), EddErrors.OriginalSampleRequiredForQCType)
                 ElseIf Not r.IsNull("OriginalClientSampleID") AndAlso Not r.IsNull("OriginalLabSampleID") Then
