@@ -672,7 +672,7 @@ Partial Public Class SEDDHandler
     ''' the minutes are untouched, giving "MM/dd/yyyy hh:mm:ss".
     ''' </summary>
     Private Function ConvertMonthsToUpper(ByVal dateFormat As String) As String
-        Return System.Text.RegularExpressions.Regex.Replace(dateFormat, "(?<!:)(?<!h)(?<!s)(((?<!m)m(?!m))|mm)(?!:)(?!h)(?!s)", System.Text.RegularExpressions.Regex.Match(dateFormat, "(?<!:)(?<!h)(?<!s)(([^m]m[^m])|mm)(?!:)(?!h)(?!s)").Value.ToUpper)
+        Return System.Text.RegularExpressions.Regex.Replace(dateFormat, "(?<!:)(?<!h)(?<!s)(((?<!m)m(?!m))|mm)(?!:)(?!h)(?!s)", System.Text.RegularExpressions.Regex.Match(dateFormat, "(?<!:)(?<!h)(?<!s)(((?<!m)m(?!m))|mm)(?!:)(?!h)(?!s)").Value.ToUpper)
     End Function
 
     ''' <summary>
