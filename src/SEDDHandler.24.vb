@@ -19,7 +19,7 @@ Partial Public Class SEDDHandler
         Select Case e.Cell.Column.Key
             ' A change to either key re-runs AfterCellUpdate on fourteen cells of the same row,
             ' one at a time in the order listed.
-            Case "ClientMethodID", "QCType"
+            Case "A_ClientMethodID", "QCType"
                 'Tell the EDP to update everything else in the table now that this changed
                 edp.AfterCellUpdate(sender, e.Cell.Row.Cells("A_A_AnalyteName"))
                 edp.AfterCellUpdate(sender, e.Cell.Row.Cells("A_A_AnalyteNameContext"))
