@@ -314,15 +314,23 @@ Partial Public Class SEDDHandler
         Return DBNull.Value
     End Function
     ''' <summary>
-    ''' Same rule as GetNumericResult, applied to CharacteristicValue: the stored value when it
-    ''' parses as a Double, otherwise DBNull.
+    ''' Same rule as GetNumericResult, applied to the characteristic value: the stored value when it
+    ''' parses as a Double, otherwise DBNull. As in GetCharacteristicType, the two prefixed tables
+    ''' hold it as A_PPC_C_CharacteristicValue and H_C_CharacteristicValue.
     ''' </summary>
     Public Function GetNumericCharacteristicValue(ByVal eddRow As System.Data.DataRow)
         Dim iResult As Double
+        Dim valueColumn As String = "CharacteristicValue"
+        Select Case eddRow.Table.TableName
+            Case "PrepPlusCleanCharacteristics"
+                valueColumn = "A_PPC_C_CharacteristicValue"
+            Case "HandlingCharacteristics"
+                valueColumn = "H_C_CharacteristicValue"
+        End Select
         With eddRow
-            If Not .IsNull("CharacteristicValue") AndAlso _
-                Double.TryParse(.Item("CharacteristicValue").ToString, iResult) Then
-                Return .Item("CharacteristicValue")
+            If Not .IsNull(valueColumn) AndAlso _
+                Double.TryParse(.Item(valueColumn).ToString, iResult) Then
+                Return .Item(valueColumn)
             End If
         End With
         Return DBNull.Value
@@ -363,14 +371,14 @@ Partial Public Class SEDDHandler
 #Region " CustomIsConditionMet Functions "
     ''' <summary>
     ''' True when the row carries any QC statistic. ReportedResults rows are checked for
-    ''' PercentRecovery or RPD. Every other table is checked for the A_A_ recovery, recovery limit
+    ''' RR_PercentRecovery or RR_RPD. Every other table is checked for the A_A_ recovery, recovery limit
     ''' and RPD columns, so those columns must exist there.
     ''' </summary>
     Public Function HasQC(ByVal eddRow As System.Data.DataRow, ByVal targetRow As System.Data.DataRow) As Boolean
         With eddRow
             Select Case .Table.TableName
                 Case "ReportedResults"
-                    If Not .IsNull("PercentRecovery") OrElse Not .IsNull("RPD") Then
+                    If Not .IsNull("RR_PercentRecovery") OrElse Not .IsNull("RR_RPD") Then
                         Return True
                     End If
                 Case Else
