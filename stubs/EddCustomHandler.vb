@@ -63,8 +63,7 @@ Namespace EarthSoft.EDP
         Public Overridable Function ErrorMessage(ByVal err As EddErrors) As String
             Dim name As String = err.ToString()
             If name.StartsWith("ERR") Then Return "Error " & CInt(err).ToString() & "."
-            Dim text As String = System.Text.RegularExpressions.Regex.Replace(name, "(?<=[a-z])(?=[A-Z])", " ")
-            Return text.Substring(0, 1) & text.Substring(1).ToLower().Replace("q c", "QC") & "."
+            Return System.Text.RegularExpressions.Regex.Replace(name, "(?<=[a-z])(?=[A-Z])", " ") & "."
         End Function
 
         Public Overridable Sub Grid_AfterCellUpdate(ByVal sender As Object, ByVal e As Object, ByVal edp As Object)
