@@ -1,9 +1,6 @@
 ' Stand-in for the host program's library (EarthSoft.EDP), which can't be had here: the base class
 ' of a format's handler. The host calls its Overridable members; the handler records errors
 ' through AddError and RemoveError and translates values through Remap.
-Imports System.Collections.Generic
-Imports System.Data
-Imports System.Xml
 
 Namespace EarthSoft.EDP
 

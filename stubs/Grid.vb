@@ -1,6 +1,5 @@
 ' Stand-in for the host program's data grid, which can't be had here: the cell, row, column and
 ' cell-event objects that the handler's Grid_AfterCellUpdate reads (late-bound).
-Imports System.Data
 
 Namespace Grid
 
