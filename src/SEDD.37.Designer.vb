@@ -523,10 +523,10 @@ Partial Public Class SEDD
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property A_A_ResponseUnits() As Decimal
+        Public Property A_A_ResponseUnits() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableAnalysisAnalytes.A_A_ResponseUnitsColumn),Decimal)
+                    Return CType(Me(Me.tableAnalysisAnalytes.A_A_ResponseUnitsColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'A_A_ResponseUnits' in table 'AnalysisAnalytes' is DBNull.", e)
                 End Try

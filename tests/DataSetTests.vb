@@ -26,12 +26,16 @@ Public Class DataSetTests
         Dim result As SEDD.ReportedResultsRow = AddTypedRow(ds.ReportedResults, New Dictionary(Of String, Object) From {
             {"ClientSampleID", "MW-1"}, {"RR_AnalyteName", "Benzene"}, {"RR_ExpectedResult", 5.0R}})
         Dim group As SEDD.AnalysisGroupAnalytesRow = AddTypedRow(ds.AnalysisGroupAnalytes, New Dictionary(Of String, Object) From {
-            {"ClientSampleID", "MW-2"}, {"AG_A_AnalyteName", "Toluene"}, {"AG_A_Result", "1.5"}})
+            {"ClientSampleID", "MW-2"}, {"AG_A_AnalyteName", "Toluene"}, {"AG_A_Result", "1.5"}, {"AG_A_CoeffOfDeterminationLimitType", "Control"}})
         Assert.Equal("MW-1", CStr(result("ClientSampleID")))
         Assert.Equal("Benzene", result.RR_AnalyteName)
         Assert.Equal(5.0R, result.RR_ExpectedResult)
         Assert.Equal("Toluene", group.AG_A_AnalyteName)
         Assert.Equal("1.5", group.AG_A_Result)
+        Assert.Equal("Control", group.AG_A_CoeffOfDeterminationLimitType)
+        Dim analyte As SEDD.AnalysisAnalytesRow = ds.AnalysisAnalytes.NewRow()
+        analyte.A_A_ResponseUnits = "counts"
+        Assert.Equal("counts", analyte.A_A_ResponseUnits)
 
         Dim xml As New IO.StringWriter()
         ds.WriteXml(xml)
