@@ -94,7 +94,7 @@ Partial Public Class SEDD
                     ByVal AG_A_Coeffa3 As Decimal,  _
                     ByVal AG_A_CoeffOfDetermination As Decimal,  _
                     ByVal AG_A_CoeffOfDeterminationLimitLow As Decimal,  _
-                    ByVal AG_A_CoeffOfDeterminationLimitType As Decimal,  _
+                    ByVal AG_A_CoeffOfDeterminationLimitType As String,  _
                     ByVal AG_A_Comment As String,  _
                     ByVal AG_A_CorrelationCoeff As Decimal,  _
                     ByVal AG_A_CorrelationCoeffLimitLow As Decimal,  _

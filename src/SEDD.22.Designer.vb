@@ -183,7 +183,7 @@ Partial Public Class SEDD
             MyBase.Columns.Add(Me.columnAG_A_CoeffOfDetermination)
             Me.columnAG_A_CoeffOfDeterminationLimitLow = New Global.System.Data.DataColumn("AG_A_CoeffOfDeterminationLimitLow", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAG_A_CoeffOfDeterminationLimitLow)
-            Me.columnAG_A_CoeffOfDeterminationLimitType = New Global.System.Data.DataColumn("AG_A_CoeffOfDeterminationLimitType", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAG_A_CoeffOfDeterminationLimitType = New Global.System.Data.DataColumn("AG_A_CoeffOfDeterminationLimitType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAG_A_CoeffOfDeterminationLimitType)
             Me.columnAG_A_Comment = New Global.System.Data.DataColumn("AG_A_Comment", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAG_A_Comment)

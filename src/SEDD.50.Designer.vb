@@ -328,10 +328,10 @@ Partial Public Class SEDD
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AG_A_CoeffOfDeterminationLimitType() As Decimal
+        Public Property AG_A_CoeffOfDeterminationLimitType() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableAnalysisGroupAnalytes.AG_A_CoeffOfDeterminationLimitTypeColumn),Decimal)
+                    Return CType(Me(Me.tableAnalysisGroupAnalytes.AG_A_CoeffOfDeterminationLimitTypeColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'AG_A_CoeffOfDeterminationLimitType' in table 'AnalysisGroupAn"& _ 
                             "alytes' is DBNull.", e)
