@@ -413,7 +413,7 @@ Partial Public Class SEDDHandler
             ElseIf (MethodID = METHOD_8260B) Then
                 ' Matching is exact after lowercasing, so a row is flagged only when its QC type
                 ' equals one of these three strings.
-                If (QCTP = "duplicate") OrElse (QCTP = "matrix_spike_duplicate") OrElse (QCTP = "laboratory_control_spike_duplicate") Then
+                If (QCTP = "duplicate") OrElse (QCTP = "matrix_spike_duplicate") OrElse (QCTP = "laboratory_control_sample_duplicate") Then
                     AddError(e.Row, row.Table.Columns("RR_RPD"), EddErrors.RequiredValueMissing)
                 Else
                     RemoveError(e.Row, row.Table.Columns("RR_RPD"), EddErrors.RequiredValueMissing)
@@ -444,7 +444,7 @@ Partial Public Class SEDDHandler
             ElseIf (MethodID = METHOD_8260B) Then
                 ' Uses the same three QC types as ERR48 for 8260B. Keep the two lists in step, or
                 ' a row could need an RPD without needing its limit.
-                If (QCTP = "duplicate") OrElse (QCTP = "matrix_spike_duplicate") OrElse (QCTP = "laboratory_control_spike_duplicate") Then
+                If (QCTP = "duplicate") OrElse (QCTP = "matrix_spike_duplicate") OrElse (QCTP = "laboratory_control_sample_duplicate") Then
                     AddError(e.Row, row.Table.Columns("RR_RPDLimitHigh"), EddErrors.RequiredValueMissing)
                 Else
                     RemoveError(e.Row, row.Table.Columns("RR_RPDLimitHigh"), EddErrors.RequiredValueMissing)

@@ -51,7 +51,7 @@ Partial Public Class SEDDHandler
                     ' code 66 when the limit type is null.
                     If qcType = "duplicate" OrElse _
                        qcType = "matrix_spike_duplicate" OrElse _
-                       qcType = "laboratory_control_spike_duplicate" Then
+                       qcType = "laboratory_control_sample_duplicate" Then
                         AddError(e.Row, .Table.Columns("RR_RPDLimitType"), 66)
                     Else
                         RemoveError(e.Row, .Table.Columns("RR_RPDLimitType"), 66)

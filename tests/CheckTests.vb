@@ -146,6 +146,10 @@ Public Class CheckTests
         Assert.Empty(Codes(host, spike, "RR_Result"))
         spike("RR_LabQualifiers") = DBNull.Value
         Assert.Equal({CType(26, EddErrors)}, Codes(host, spike, "RR_LabQualifiers"))
+        Dim duplicate As DataRow = AddRow(host, "ReportedResults", "ClientMethodID=8260B", "QCType=Laboratory_Control_Sample_Duplicate")
+        Assert.Equal({EddErrors.RequiredValueMissing}, Codes(host, duplicate, "RR_RPD"))
+        Assert.Equal({EddErrors.RequiredValueMissing}, Codes(host, duplicate, "RR_RPDLimitHigh"))
+        Assert.Equal({EddErrors.ERR66}, Codes(host, duplicate, "RR_RPDLimitType"))
 
         Dim header As DataRow = AddRow(host, "Header", "ClientName=Client")
         Assert.Equal({CType(23, EddErrors)}, Codes(host, header, "ClientID"))
