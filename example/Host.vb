@@ -154,7 +154,7 @@ Public Class Host
                 Dim test As DataRow = tests.NewRow()
                 test("sample_id") = Handler.GetSampleID(row, test)
                 test("analytic_method") = row(Levels(level, 2)).ToString()
-                test("analysis_date") = If(Levels(level, 3).Length = 0, #1/1/1900#, CDate(row(Levels(level, 3)).ToString()))
+                test("analysis_date") = If(Levels(level, 3).Length = 0, #1/1/1900#, If(row.IsNull(Levels(level, 3)), DBNull.Value, CDate(row(Levels(level, 3)).ToString())))
                 test("fraction") = Handler.Remap(row("Filtered").ToString(), "Filtered", row, "fraction", test)
                 test("column_number") = "NA"
                 Dim testType As String = Levels(level, 4)

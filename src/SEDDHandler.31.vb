@@ -23,12 +23,12 @@ Partial Public Class SEDDHandler
     Public Function GetSampleID(ByVal eddRow As System.Data.DataRow, ByVal targetRow As System.Data.DataRow) As Integer
         ' Last ClientSampleID looked up; the incoming value is compared against it to decide
         ' whether a new filter is needed.
-        Static eddValue As String = String.Empty
+        Static eddValue As String = Nothing
         ' Id found for eddValue, returned unchanged for as long as the sample code repeats.
         Static DTValue As Integer
         Dim editMask As String
         editMask = eddRow("ClientSampleID").ToString
-        If Not eddValue.Equals(editMask) Then
+        If Not String.Equals(eddValue, editMask) Then
             eddValue = editMask
             ' The filter is set on the table's shared DefaultView, so it replaces whatever filter
             ' that view had and stays applied after this method returns.
@@ -118,7 +118,7 @@ Partial Public Class SEDDHandler
         editMask.fraction = [Remap](eddRow("Filtered").ToString, "Filtered", eddRow, "fraction", targetRow)
         ' The text of A_AnalyzedDate is converted into the key's Date field, and that converted
         ' value is used both for the cache comparison and in the filter.
-        editMask.analysis_date = eddRow("A_AnalyzedDate").ToString
+        If Not eddRow.IsNull("A_AnalyzedDate") Then editMask.analysis_date = eddRow("A_AnalyzedDate").ToString
         editMask.column_number = "NA"
         ' Unlike the fixed-type lookups, the test type comes from the EDD row; a zero-length remap
         ' result drops the test_type clause, so the match is made without it.

@@ -62,7 +62,9 @@ Public Class CreateTests
         Dim host As New Host()
         Dim ds As DataSet = Target()
         Dim result As DataRow = ds.Tables("dt_result").NewRow()
-        Dim row As DataRow = AddRow(host, "SamplePlusCharacteristics", "ClientSampleID=MW-1", "ClientMethodID=8260B", "Filtered=No")
+        Dim row As DataRow = AddRow(host, "SamplePlusCharacteristics", "ClientMethodID=8260B", "Filtered=No")
+        Assert.Equal(-1, host.Handler.GetSampleID(row, result))
+        row("ClientSampleID") = "MW-1"
         Assert.Equal(70, host.Handler.GetSamplePlusMethodTestID(row, result))
         ds.Tables("dt_test").DefaultView.RowFilter = "test_id = 0"
         Assert.Equal(70, host.Handler.GetSamplePlusMethodTestID(row, result))
@@ -74,6 +76,8 @@ Public Class CreateTests
         Assert.Equal(-1, host.Handler.GetSamplePlusMethodTestID(row, result))
         row("ClientSampleID") = "MW-9"
         Assert.Equal(-1, host.Handler.GetSampleID(row, result))
+        Dim undated As DataRow = AddRow(host, "AnalysisAnalytes", "ClientSampleID=MW-1", "A_ClientMethodID=8260B", "Filtered=No")
+        Assert.Equal(70, host.Handler.GetAnalysisTestID(undated, result))
     End Sub
 
     <Fact>
