@@ -168,7 +168,7 @@ Partial Public Class SEDDHandler
                                     Dim matrixID As String = CType(fac, Xml.Schema.XmlSchemaEnumerationFacet).Value.Trim
                                     Dim mediumMatrx As String = String.Empty
                                     ' get our MatrixMedium annotation
-                                    If CType(fac, Xml.Schema.XmlSchemaEnumerationFacet).UnhandledAttributes.Length > 0 Then
+                                    If CType(fac, Xml.Schema.XmlSchemaEnumerationFacet).UnhandledAttributes IsNot Nothing AndAlso CType(fac, Xml.Schema.XmlSchemaEnumerationFacet).UnhandledAttributes.Length > 0 Then
                                         mediumMatrx = CType(fac, Xml.Schema.XmlSchemaEnumerationFacet).UnhandledAttributes(0).Value.Trim()
 
                                         ' Several matrices can share one medium, so this check
