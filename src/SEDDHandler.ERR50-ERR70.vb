@@ -41,9 +41,9 @@ Partial Public Class SEDDHandler
                         ' The error is attached to the RR_RPDLimitType column passed in, whichever
                         ' column's change triggered the rule, so the flag sits on the field that
                         ' needs filling.
-                        AddError(e.Row, .Table.Columns("RR_RPDLimitType"), 66)
+                        AddError(e.Row, .Table.Columns("RR_RPDLimitType"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("RR_RPDLimitType"), 66)
+                        RemoveError(e.Row, .Table.Columns("RR_RPDLimitType"), EddErrors.ERR66)
                     End If
                 ElseIf method = METHOD_8260B Then
                     ' 8260B needs it on all three duplicate kinds. For example, QCType
@@ -52,19 +52,19 @@ Partial Public Class SEDDHandler
                     If qcType = "duplicate" OrElse _
                        qcType = "matrix_spike_duplicate" OrElse _
                        qcType = "laboratory_control_sample_duplicate" Then
-                        AddError(e.Row, .Table.Columns("RR_RPDLimitType"), 66)
+                        AddError(e.Row, .Table.Columns("RR_RPDLimitType"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("RR_RPDLimitType"), 66)
+                        RemoveError(e.Row, .Table.Columns("RR_RPDLimitType"), EddErrors.ERR66)
                     End If
                 Else
                     ' Methods other than the two known ones carry no requirement, so any earlier
                     ' flag is removed.
-                    RemoveError(e.Row, .Table.Columns("RR_RPDLimitType"), 66)
+                    RemoveError(e.Row, .Table.Columns("RR_RPDLimitType"), EddErrors.ERR66)
                 End If
             Else
                 ' Reached when the field is filled or a deciding column is empty; in either case
                 ' the requirement no longer applies.
-                RemoveError(e.Row, .Table.Columns("RR_RPDLimitType"), 66)
+                RemoveError(e.Row, .Table.Columns("RR_RPDLimitType"), EddErrors.ERR66)
             End If
         End With
     End Sub
@@ -83,24 +83,24 @@ Partial Public Class SEDDHandler
                     ' that code.
                     If _methodIsm012_SampleTypes.Contains(qcType) AndAlso _
                        qcType <> "non-client_sample" Then
-                        AddError(e.Row, .Table.Columns("A_PPC_FinalAmount"), 66)
+                        AddError(e.Row, .Table.Columns("A_PPC_FinalAmount"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("A_PPC_FinalAmount"), 66)
+                        RemoveError(e.Row, .Table.Columns("A_PPC_FinalAmount"), EddErrors.ERR66)
                     End If
                 ElseIf method = METHOD_8260B Then
                     ' For 8260B, list membership alone decides; there is no non-client exclusion
                     ' in this branch.
                     If _method8260b_SampleTypes.Contains(qcType) Then
-                        AddError(e.Row, .Table.Columns("A_PPC_FinalAmount"), 66)
+                        AddError(e.Row, .Table.Columns("A_PPC_FinalAmount"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("A_PPC_FinalAmount"), 66)
+                        RemoveError(e.Row, .Table.Columns("A_PPC_FinalAmount"), EddErrors.ERR66)
                     End If
                 Else
-                    RemoveError(e.Row, .Table.Columns("A_PPC_FinalAmount"), 66)
+                    RemoveError(e.Row, .Table.Columns("A_PPC_FinalAmount"), EddErrors.ERR66)
                 End If
             Else
                 ' Clearing here is what removes the flag once a final amount is entered.
-                RemoveError(e.Row, .Table.Columns("A_PPC_FinalAmount"), 66)
+                RemoveError(e.Row, .Table.Columns("A_PPC_FinalAmount"), EddErrors.ERR66)
             End If
         End With
     End Sub
@@ -173,21 +173,21 @@ Partial Public Class SEDDHandler
                 If method = METHOD_ISM012 Then
                     If _methodIsm012_SampleTypes.Contains(qcType) AndAlso _
                        qcType <> "non-client_sample" Then
-                        AddError(e.Row, .Table.Columns("A_PPC_PreparedDate"), 66)
+                        AddError(e.Row, .Table.Columns("A_PPC_PreparedDate"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("A_PPC_PreparedDate"), 66)
+                        RemoveError(e.Row, .Table.Columns("A_PPC_PreparedDate"), EddErrors.ERR66)
                     End If
                 ElseIf method = METHOD_8260B Then
                     If _method8260b_SampleTypes.Contains(qcType) Then
-                        AddError(e.Row, .Table.Columns("A_PPC_PreparedDate"), 66)
+                        AddError(e.Row, .Table.Columns("A_PPC_PreparedDate"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("A_PPC_PreparedDate"), 66)
+                        RemoveError(e.Row, .Table.Columns("A_PPC_PreparedDate"), EddErrors.ERR66)
                     End If
                 Else
-                    RemoveError(e.Row, .Table.Columns("A_PPC_PreparedDate"), 66)
+                    RemoveError(e.Row, .Table.Columns("A_PPC_PreparedDate"), EddErrors.ERR66)
                 End If
             Else
-                RemoveError(e.Row, .Table.Columns("A_PPC_PreparedDate"), 66)
+                RemoveError(e.Row, .Table.Columns("A_PPC_PreparedDate"), EddErrors.ERR66)
             End If
         End With
     End Sub
@@ -202,15 +202,15 @@ Partial Public Class SEDDHandler
                 If method = METHOD_ISM012 Then
                     If _methodIsm012_SampleTypes.Contains(qcType) AndAlso _
                        qcType <> "non-client_sample" Then
-                        AddError(e.Row, .Table.Columns("A_A_ClientAnalyteName"), 66)
+                        AddError(e.Row, .Table.Columns("A_A_ClientAnalyteName"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("A_A_ClientAnalyteName"), 66)
+                        RemoveError(e.Row, .Table.Columns("A_A_ClientAnalyteName"), EddErrors.ERR66)
                     End If
                 Else
-                    RemoveError(e.Row, .Table.Columns("A_A_ClientAnalyteName"), 66)
+                    RemoveError(e.Row, .Table.Columns("A_A_ClientAnalyteName"), EddErrors.ERR66)
                 End If
             Else
-                RemoveError(e.Row, .Table.Columns("A_A_ClientAnalyteName"), 66)
+                RemoveError(e.Row, .Table.Columns("A_A_ClientAnalyteName"), EddErrors.ERR66)
             End If
         End With
     End Sub
@@ -250,15 +250,15 @@ Partial Public Class SEDDHandler
                 Dim method As String = .Item("A_ClientMethodID").ToString.ToUpper
                 If method = METHOD_8260B Then
                     If _method8260b_SampleTypes.Contains(qcType) Then
-                        AddError(e.Row, .Table.Columns("A_A_PercentRecovery"), 66)
+                        AddError(e.Row, .Table.Columns("A_A_PercentRecovery"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("A_A_PercentRecovery"), 66)
+                        RemoveError(e.Row, .Table.Columns("A_A_PercentRecovery"), EddErrors.ERR66)
                     End If
                 Else
-                    RemoveError(e.Row, .Table.Columns("A_A_PercentRecovery"), 66)
+                    RemoveError(e.Row, .Table.Columns("A_A_PercentRecovery"), EddErrors.ERR66)
                 End If
             Else
-                RemoveError(e.Row, .Table.Columns("A_A_PercentRecovery"), 66)
+                RemoveError(e.Row, .Table.Columns("A_A_PercentRecovery"), EddErrors.ERR66)
             End If
         End With
     End Sub
@@ -273,15 +273,15 @@ Partial Public Class SEDDHandler
                 If method = METHOD_ISM012 Then
                     If _methodIsm012_SampleTypes.Contains(qcType) AndAlso _
                        qcType <> "non-client_sample" Then
-                        AddError(e.Row, .Table.Columns("A_A_LotNumber"), 66)
+                        AddError(e.Row, .Table.Columns("A_A_LotNumber"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("A_A_LotNumber"), 66)
+                        RemoveError(e.Row, .Table.Columns("A_A_LotNumber"), EddErrors.ERR66)
                     End If
                 Else
-                    RemoveError(e.Row, .Table.Columns("A_A_LotNumber"), 66)
+                    RemoveError(e.Row, .Table.Columns("A_A_LotNumber"), EddErrors.ERR66)
                 End If
             Else
-                RemoveError(e.Row, .Table.Columns("A_A_LotNumber"), 66)
+                RemoveError(e.Row, .Table.Columns("A_A_LotNumber"), EddErrors.ERR66)
             End If
         End With
     End Sub
@@ -295,15 +295,15 @@ Partial Public Class SEDDHandler
                 If method = METHOD_ISM012 Then
                     If _methodIsm012_SampleTypes.Contains(qcType) AndAlso _
                        qcType <> "non-client_sample" Then
-                        AddError(e.Row, .Table.Columns("A_A_PeakID"), 66)
+                        AddError(e.Row, .Table.Columns("A_A_PeakID"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("A_A_PeakID"), 66)
+                        RemoveError(e.Row, .Table.Columns("A_A_PeakID"), EddErrors.ERR66)
                     End If
                 Else
-                    RemoveError(e.Row, .Table.Columns("A_A_PeakID"), 66)
+                    RemoveError(e.Row, .Table.Columns("A_A_PeakID"), EddErrors.ERR66)
                 End If
             Else
-                RemoveError(e.Row, .Table.Columns("A_A_PeakID"), 66)
+                RemoveError(e.Row, .Table.Columns("A_A_PeakID"), EddErrors.ERR66)
             End If
         End With
     End Sub
@@ -317,15 +317,15 @@ Partial Public Class SEDDHandler
                 If method = METHOD_ISM012 Then
                     If _methodIsm012_SampleTypes.Contains(qcType) AndAlso _
                        qcType <> "non-client_sample" Then
-                        AddError(e.Row, .Table.Columns("A_A_QuantitationLimit"), 66)
+                        AddError(e.Row, .Table.Columns("A_A_QuantitationLimit"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("A_A_QuantitationLimit"), 66)
+                        RemoveError(e.Row, .Table.Columns("A_A_QuantitationLimit"), EddErrors.ERR66)
                     End If
                 Else
-                    RemoveError(e.Row, .Table.Columns("A_A_QuantitationLimit"), 66)
+                    RemoveError(e.Row, .Table.Columns("A_A_QuantitationLimit"), EddErrors.ERR66)
                 End If
             Else
-                RemoveError(e.Row, .Table.Columns("A_A_QuantitationLimit"), 66)
+                RemoveError(e.Row, .Table.Columns("A_A_QuantitationLimit"), EddErrors.ERR66)
             End If
         End With
     End Sub
@@ -368,23 +368,23 @@ Partial Public Class SEDDHandler
                     ' There is no non-client_sample exclusion here. Any QC type in the ISM01.2
                     ' list needs a lab sample ID, including that code if the list holds it.
                     If _methodIsm012_SampleTypes.Contains(qcType) Then
-                        AddError(e.Row, .Table.Columns("LabSampleID"), 66)
+                        AddError(e.Row, .Table.Columns("LabSampleID"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("LabSampleID"), 66)
+                        RemoveError(e.Row, .Table.Columns("LabSampleID"), EddErrors.ERR66)
                     End If
                 ElseIf method = METHOD_8260B Then
                     ' This branch uses the 8260B list, so LabSampleID can be required under either
                     ' method.
                     If _method8260b_SampleTypes.Contains(qcType) Then
-                        AddError(e.Row, .Table.Columns("LabSampleID"), 66)
+                        AddError(e.Row, .Table.Columns("LabSampleID"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("LabSampleID"), 66)
+                        RemoveError(e.Row, .Table.Columns("LabSampleID"), EddErrors.ERR66)
                     End If
                 Else
-                    RemoveError(e.Row, .Table.Columns("LabSampleID"), 66)
+                    RemoveError(e.Row, .Table.Columns("LabSampleID"), EddErrors.ERR66)
                 End If
             Else
-                RemoveError(e.Row, .Table.Columns("LabSampleID"), 66)
+                RemoveError(e.Row, .Table.Columns("LabSampleID"), EddErrors.ERR66)
             End If
         End With
     End Sub
@@ -397,15 +397,15 @@ Partial Public Class SEDDHandler
                 If method = METHOD_ISM012 Then
                     If _methodIsm012_SampleTypes.Contains(qcType) AndAlso _
                        qcType <> "non-client_sample" Then
-                        AddError(e.Row, .Table.Columns("A_A_StandardSource"), 66)
+                        AddError(e.Row, .Table.Columns("A_A_StandardSource"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("A_A_StandardSource"), 66)
+                        RemoveError(e.Row, .Table.Columns("A_A_StandardSource"), EddErrors.ERR66)
                     End If
                 Else
-                    RemoveError(e.Row, .Table.Columns("A_A_StandardSource"), 66)
+                    RemoveError(e.Row, .Table.Columns("A_A_StandardSource"), EddErrors.ERR66)
                 End If
             Else
-                RemoveError(e.Row, .Table.Columns("A_A_StandardSource"), 66)
+                RemoveError(e.Row, .Table.Columns("A_A_StandardSource"), EddErrors.ERR66)
             End If
         End With
     End Sub
@@ -428,15 +428,15 @@ Partial Public Class SEDDHandler
                        qcType = "duplicate" OrElse _
                        qcType = "matrix_spike" OrElse _
                        qcType = "matrix_spike_duplicate" Then
-                        AddError(e.Row, .Table.Columns("CustodyID"), 66)
+                        AddError(e.Row, .Table.Columns("CustodyID"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("CustodyID"), 66)
+                        RemoveError(e.Row, .Table.Columns("CustodyID"), EddErrors.ERR66)
                     End If
                 Else
-                    RemoveError(e.Row, .Table.Columns("CustodyID"), 66)
+                    RemoveError(e.Row, .Table.Columns("CustodyID"), EddErrors.ERR66)
                 End If
             Else
-                RemoveError(e.Row, .Table.Columns("CustodyID"), 66)
+                RemoveError(e.Row, .Table.Columns("CustodyID"), EddErrors.ERR66)
             End If
         End With
     End Sub
@@ -453,15 +453,15 @@ Partial Public Class SEDDHandler
                        qcType = "duplicate" OrElse _
                        qcType = "matrix_spike" OrElse _
                        qcType = "matrix_spike_duplicate" Then
-                        AddError(e.Row, .Table.Columns("MethodBatch"), 66)
+                        AddError(e.Row, .Table.Columns("MethodBatch"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("MethodBatch"), 66)
+                        RemoveError(e.Row, .Table.Columns("MethodBatch"), EddErrors.ERR66)
                     End If
                 Else
-                    RemoveError(e.Row, .Table.Columns("MethodBatch"), 66)
+                    RemoveError(e.Row, .Table.Columns("MethodBatch"), EddErrors.ERR66)
                 End If
             Else
-                RemoveError(e.Row, .Table.Columns("MethodBatch"), 66)
+                RemoveError(e.Row, .Table.Columns("MethodBatch"), EddErrors.ERR66)
             End If
         End With
     End Sub
@@ -477,15 +477,15 @@ Partial Public Class SEDDHandler
                     ' Exact match after lowercasing; any other QC type, including the other
                     ' duplicate kinds, clears the error.
                     If qcType = "laboratory_control_sample_duplicate" Then
-                        AddError(e.Row, .Table.Columns("OriginalLabSampleID"), 66)
+                        AddError(e.Row, .Table.Columns("OriginalLabSampleID"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("OriginalLabSampleID"), 66)
+                        RemoveError(e.Row, .Table.Columns("OriginalLabSampleID"), EddErrors.ERR66)
                     End If
                 Else
-                    RemoveError(e.Row, .Table.Columns("OriginalLabSampleID"), 66)
+                    RemoveError(e.Row, .Table.Columns("OriginalLabSampleID"), EddErrors.ERR66)
                 End If
             Else
-                RemoveError(e.Row, .Table.Columns("OriginalLabSampleID"), 66)
+                RemoveError(e.Row, .Table.Columns("OriginalLabSampleID"), EddErrors.ERR66)
             End If
         End With
     End Sub
@@ -500,15 +500,15 @@ Partial Public Class SEDDHandler
                 Dim method As String = .Item(prefix & "ClientMethodID").ToString.ToUpper
                 If method = METHOD_8260B Then
                     If _method8260b_SampleTypes.Contains(qcType) Then
-                        AddError(e.Row, .Table.Columns("ProjectName"), 66)
+                        AddError(e.Row, .Table.Columns("ProjectName"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("ProjectName"), 66)
+                        RemoveError(e.Row, .Table.Columns("ProjectName"), EddErrors.ERR66)
                     End If
                 Else
-                    RemoveError(e.Row, .Table.Columns("ProjectName"), 66)
+                    RemoveError(e.Row, .Table.Columns("ProjectName"), EddErrors.ERR66)
                 End If
             Else
-                RemoveError(e.Row, .Table.Columns("ProjectName"), 66)
+                RemoveError(e.Row, .Table.Columns("ProjectName"), EddErrors.ERR66)
             End If
         End With
     End Sub
@@ -523,15 +523,15 @@ Partial Public Class SEDDHandler
                 Dim method As String = .Item(prefix & "ClientMethodID").ToString.ToUpper
                 If method = METHOD_8260B Then
                     If _method8260b_SampleTypes.Contains(qcType) Then
-                        AddError(e.Row, .Table.Columns("A_AnalyzedAmount"), 66)
+                        AddError(e.Row, .Table.Columns("A_AnalyzedAmount"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("A_AnalyzedAmount"), 66)
+                        RemoveError(e.Row, .Table.Columns("A_AnalyzedAmount"), EddErrors.ERR66)
                     End If
                 Else
-                    RemoveError(e.Row, .Table.Columns("A_AnalyzedAmount"), 66)
+                    RemoveError(e.Row, .Table.Columns("A_AnalyzedAmount"), EddErrors.ERR66)
                 End If
             Else
-                RemoveError(e.Row, .Table.Columns("A_AnalyzedAmount"), 66)
+                RemoveError(e.Row, .Table.Columns("A_AnalyzedAmount"), EddErrors.ERR66)
             End If
         End With
     End Sub
@@ -547,17 +547,17 @@ Partial Public Class SEDDHandler
                 Dim method As String = .Item(prefix & "ClientMethodID").ToString.ToUpper
                 If method = METHOD_8260B Then
                     If _method8260b_SampleTypes.Contains(qcType) Then
-                        AddError(e.Row, .Table.Columns("A_HeatedPurge"), 66)
+                        AddError(e.Row, .Table.Columns("A_HeatedPurge"), EddErrors.ERR66)
                     Else
-                        RemoveError(e.Row, .Table.Columns("A_HeatedPurge"), 66)
+                        RemoveError(e.Row, .Table.Columns("A_HeatedPurge"), EddErrors.ERR66)
                     End If
                 Else
-                    RemoveError(e.Row, .Table.Columns("A_HeatedPurge"), 66)
+                    RemoveError(e.Row, .Table.Columns("A_HeatedPurge"), EddErrors.ERR66)
                 End If
             Else
                 ' A filled A_HeatedPurge, or a missing method or QC type, lands here and removes
                 ' any earlier code 66 on the column.
-                RemoveError(e.Row, .Table.Columns("A_HeatedPurge"), 66)
+                RemoveError(e.Row, .Table.Columns("A_HeatedPurge"), EddErrors.ERR66)
             End If
         End With
     End Sub
