@@ -26,10 +26,10 @@ Partial Public Class SEDDHandler
         Static eddValue As String = Nothing
         ' Id found for eddValue, returned unchanged for as long as the sample code repeats.
         Static DTValue As Integer
-        Dim editMask As String
-        editMask = eddRow("ClientSampleID").ToString
-        If Not String.Equals(eddValue, editMask) Then
-            eddValue = editMask
+        Dim lookupKey As String
+        lookupKey = eddRow("ClientSampleID").ToString
+        If Not String.Equals(eddValue, lookupKey) Then
+            eddValue = lookupKey
             ' The filter is set on the table's shared DefaultView, so it replaces whatever filter
             ' that view had and stays applied after this method returns.
             Dim dv As System.Data.DataView = targetRow.Table.DataSet.Tables("dt_sample").DefaultView
@@ -58,36 +58,36 @@ Partial Public Class SEDDHandler
         ' structure, and Equals compares the two keys field by field.
         Static keyValue As EddCustomHandler.TestAlternateKey
         Static DTValue As Integer
-        Dim editMask As EddCustomHandler.TestAlternateKey
+        Dim lookupKey As EddCustomHandler.TestAlternateKey
         ' Calling GetSampleID here also updates that method's own cache; a sample id of -1 goes
         ' into the key and the filter as it is.
-        editMask.sample_id = Me.GetSampleID(eddRow, targetRow)
-        editMask.analytic_method = eddRow("ClientMethodID").ToString
+        lookupKey.sample_id = Me.GetSampleID(eddRow, targetRow)
+        lookupKey.analytic_method = eddRow("ClientMethodID").ToString
         ' Remap from the base handler turns the EDD Filtered value into the fraction code; when
         ' the result has zero length, the fraction clause is left out of the filter.
-        editMask.fraction = [Remap](eddRow("Filtered").ToString, "Filtered", eddRow, "fraction", targetRow)
+        lookupKey.fraction = [Remap](eddRow("Filtered").ToString, "Filtered", eddRow, "fraction", targetRow)
         ' The string is converted into the Date field, giving 1 January 1900 under either
         ' day-first or month-first culture; that is not Date.MinValue, so the date clause is
         ' always added at this level.
-        editMask.analysis_date = "1/1/1900"
-        editMask.column_number = "NA"
-        editMask.test_type = "SPM"
+        lookupKey.analysis_date = "1/1/1900"
+        lookupKey.column_number = "NA"
+        lookupKey.test_type = "SPM"
         ' Any change in sample, method or fraction forces a new dt_test filter; identical
         ' consecutive keys return the stored test_id without touching the view.
-        If Not keyValue.Equals(editMask) Then
-            keyValue = editMask
+        If Not keyValue.Equals(lookupKey) Then
+            keyValue = lookupKey
             ' 255 is only the starting capacity; the builder grows if the clauses run longer.
             Dim filter As New System.Text.StringBuilder(255)
             ' Example: sample_id 42, method 8260B and fraction T give sample_id = '42' AND
             ' analytic_method = '8260B' AND analysis_date = #1900-01-01 00:00:00# AND fraction =
             ' 'T' AND column_number = 'NA' AND test_type = 'SPM'.
-            filter.Append("sample_id = '" & editMask.sample_id & "' AND analytic_method = '" & editMask.analytic_method.Replace("'", "''") & "' ")
+            filter.Append("sample_id = '" & lookupKey.sample_id & "' AND analytic_method = '" & lookupKey.analytic_method.Replace("'", "''") & "' ")
             ' The date is written as yyyy-MM-dd HH:mm:ss between # signs, the date literal form
             ' RowFilter accepts; the clause is dropped only when the date equals Date.MinValue.
-            If Not editMask.analysis_date.Equals(Date.MinValue) Then filter.Append(" AND analysis_date = #" & editMask.analysis_date.ToString("yyyy-MM-dd HH:mm:ss") & "# ")
-            If editMask.fraction.Length > 0 Then filter.Append(" AND fraction = '" & editMask.fraction.Replace("'", "''") & "' ")
-            If editMask.column_number.Length > 0 Then filter.Append(" AND column_number = '" & editMask.column_number.Replace("'", "''") & "' ")
-            If editMask.test_type.Length > 0 Then filter.Append(" AND test_type = '" & editMask.test_type.Replace("'", "''") & "' ")
+            If Not lookupKey.analysis_date.Equals(Date.MinValue) Then filter.Append(" AND analysis_date = #" & lookupKey.analysis_date.ToString("yyyy-MM-dd HH:mm:ss") & "# ")
+            If lookupKey.fraction.Length > 0 Then filter.Append(" AND fraction = '" & lookupKey.fraction.Replace("'", "''") & "' ")
+            If lookupKey.column_number.Length > 0 Then filter.Append(" AND column_number = '" & lookupKey.column_number.Replace("'", "''") & "' ")
+            If lookupKey.test_type.Length > 0 Then filter.Append(" AND test_type = '" & lookupKey.test_type.Replace("'", "''") & "' ")
             ' dt_test's DefaultView is shared by all five test-id lookups, so each call that
             ' filters replaces the filter left by the previous one.
             Dim dv As System.Data.DataView = targetRow.Table.DataSet.Tables("dt_test").DefaultView
@@ -112,25 +112,25 @@ Partial Public Class SEDDHandler
     Public Function GetAnalysisTestID(ByVal eddRow As System.Data.DataRow, ByVal targetRow As System.Data.DataRow) As Integer
         Static keyValue As EddCustomHandler.TestAlternateKey
         Static DTValue As Integer
-        Dim editMask As EddCustomHandler.TestAlternateKey
-        editMask.sample_id = Me.GetSampleID(eddRow, targetRow)
-        editMask.analytic_method = eddRow("A_ClientMethodID").ToString
-        editMask.fraction = [Remap](eddRow("Filtered").ToString, "Filtered", eddRow, "fraction", targetRow)
+        Dim lookupKey As EddCustomHandler.TestAlternateKey
+        lookupKey.sample_id = Me.GetSampleID(eddRow, targetRow)
+        lookupKey.analytic_method = eddRow("A_ClientMethodID").ToString
+        lookupKey.fraction = [Remap](eddRow("Filtered").ToString, "Filtered", eddRow, "fraction", targetRow)
         ' The text of A_AnalyzedDate is converted into the key's Date field, and that converted
         ' value is used both for the cache comparison and in the filter.
-        If Not eddRow.IsNull("A_AnalyzedDate") Then editMask.analysis_date = eddRow("A_AnalyzedDate").ToString
-        editMask.column_number = "NA"
+        If Not eddRow.IsNull("A_AnalyzedDate") Then lookupKey.analysis_date = eddRow("A_AnalyzedDate").ToString
+        lookupKey.column_number = "NA"
         ' Unlike the fixed-type lookups, the test type comes from the EDD row; a zero-length remap
         ' result drops the test_type clause, so the match is made without it.
-        editMask.test_type = [Remap](eddRow("A_AnalysisType").ToString, "A_AnalysisType", eddRow, "test_type", targetRow)
-        If Not keyValue.Equals(editMask) Then
-            keyValue = editMask
+        lookupKey.test_type = [Remap](eddRow("A_AnalysisType").ToString, "A_AnalysisType", eddRow, "test_type", targetRow)
+        If Not keyValue.Equals(lookupKey) Then
+            keyValue = lookupKey
             Dim filter As New System.Text.StringBuilder(255)
-            filter.Append("sample_id = '" & editMask.sample_id & "' AND analytic_method = '" & editMask.analytic_method.Replace("'", "''") & "' ")
-            If Not editMask.analysis_date.Equals(Date.MinValue) Then filter.Append(" AND analysis_date = #" & editMask.analysis_date.ToString("yyyy-MM-dd HH:mm:ss") & "# ")
-            If editMask.fraction.Length > 0 Then filter.Append(" AND fraction = '" & editMask.fraction.Replace("'", "''") & "' ")
-            If editMask.column_number.Length > 0 Then filter.Append(" AND column_number = '" & editMask.column_number.Replace("'", "''") & "' ")
-            If editMask.test_type.Length > 0 Then filter.Append(" AND test_type = '" & editMask.test_type.Replace("'", "''") & "' ")
+            filter.Append("sample_id = '" & lookupKey.sample_id & "' AND analytic_method = '" & lookupKey.analytic_method.Replace("'", "''") & "' ")
+            If Not lookupKey.analysis_date.Equals(Date.MinValue) Then filter.Append(" AND analysis_date = #" & lookupKey.analysis_date.ToString("yyyy-MM-dd HH:mm:ss") & "# ")
+            If lookupKey.fraction.Length > 0 Then filter.Append(" AND fraction = '" & lookupKey.fraction.Replace("'", "''") & "' ")
+            If lookupKey.column_number.Length > 0 Then filter.Append(" AND column_number = '" & lookupKey.column_number.Replace("'", "''") & "' ")
+            If lookupKey.test_type.Length > 0 Then filter.Append(" AND test_type = '" & lookupKey.test_type.Replace("'", "''") & "' ")
             Dim dv As System.Data.DataView = targetRow.Table.DataSet.Tables("dt_test").DefaultView
             dv.RowFilter = filter.ToString
             If dv.Count > 0 Then
@@ -149,23 +149,23 @@ Partial Public Class SEDDHandler
     Public Function GetPrepPlusCleanupTestID(ByVal eddRow As System.Data.DataRow, ByVal targetRow As System.Data.DataRow) As Integer
         Static keyValue As EddCustomHandler.TestAlternateKey
         Static DTValue As Integer
-        Dim editMask As EddCustomHandler.TestAlternateKey
-        editMask.sample_id = Me.GetSampleID(eddRow, targetRow)
-        editMask.analytic_method = eddRow("A_PPC_ClientMethodID").ToString
-        editMask.fraction = [Remap](eddRow("Filtered").ToString, "Filtered", eddRow, "fraction", targetRow)
-        editMask.analysis_date = "1/1/1900"
-        editMask.column_number = "NA"
+        Dim lookupKey As EddCustomHandler.TestAlternateKey
+        lookupKey.sample_id = Me.GetSampleID(eddRow, targetRow)
+        lookupKey.analytic_method = eddRow("A_PPC_ClientMethodID").ToString
+        lookupKey.fraction = [Remap](eddRow("Filtered").ToString, "Filtered", eddRow, "fraction", targetRow)
+        lookupKey.analysis_date = "1/1/1900"
+        lookupKey.column_number = "NA"
         ' SPM.A.PPC is also the prefix that GetCharacteristicType gives to
         ' PrepPlusCleanCharacteristics rows.
-        editMask.test_type = "SPM.A.PPC"
-        If Not keyValue.Equals(editMask) Then
-            keyValue = editMask
+        lookupKey.test_type = "SPM.A.PPC"
+        If Not keyValue.Equals(lookupKey) Then
+            keyValue = lookupKey
             Dim filter As New System.Text.StringBuilder(255)
-            filter.Append("sample_id = '" & editMask.sample_id & "' AND analytic_method = '" & editMask.analytic_method.Replace("'", "''") & "' ")
-            If Not editMask.analysis_date.Equals(Date.MinValue) Then filter.Append(" AND analysis_date = #" & editMask.analysis_date.ToString("yyyy-MM-dd HH:mm:ss") & "# ")
-            If editMask.fraction.Length > 0 Then filter.Append(" AND fraction = '" & editMask.fraction.Replace("'", "''") & "' ")
-            If editMask.column_number.Length > 0 Then filter.Append(" AND column_number = '" & editMask.column_number.Replace("'", "''") & "' ")
-            If editMask.test_type.Length > 0 Then filter.Append(" AND test_type = '" & editMask.test_type.Replace("'", "''") & "' ")
+            filter.Append("sample_id = '" & lookupKey.sample_id & "' AND analytic_method = '" & lookupKey.analytic_method.Replace("'", "''") & "' ")
+            If Not lookupKey.analysis_date.Equals(Date.MinValue) Then filter.Append(" AND analysis_date = #" & lookupKey.analysis_date.ToString("yyyy-MM-dd HH:mm:ss") & "# ")
+            If lookupKey.fraction.Length > 0 Then filter.Append(" AND fraction = '" & lookupKey.fraction.Replace("'", "''") & "' ")
+            If lookupKey.column_number.Length > 0 Then filter.Append(" AND column_number = '" & lookupKey.column_number.Replace("'", "''") & "' ")
+            If lookupKey.test_type.Length > 0 Then filter.Append(" AND test_type = '" & lookupKey.test_type.Replace("'", "''") & "' ")
             Dim dv As System.Data.DataView = targetRow.Table.DataSet.Tables("dt_test").DefaultView
             dv.RowFilter = filter.ToString
             If dv.Count > 0 Then
@@ -184,23 +184,23 @@ Partial Public Class SEDDHandler
     Public Function GetHandlingTestID(ByVal eddRow As System.Data.DataRow, ByVal targetRow As System.Data.DataRow) As Integer
         Static keyValue As EddCustomHandler.TestAlternateKey
         Static DTValue As Integer
-        Dim editMask As EddCustomHandler.TestAlternateKey
-        editMask.sample_id = Me.GetSampleID(eddRow, targetRow)
-        editMask.analytic_method = eddRow("H_ClientMethodID").ToString
-        editMask.fraction = [Remap](eddRow("Filtered").ToString, "Filtered", eddRow, "fraction", targetRow)
-        editMask.analysis_date = "1/1/1900"
-        editMask.column_number = "NA"
+        Dim lookupKey As EddCustomHandler.TestAlternateKey
+        lookupKey.sample_id = Me.GetSampleID(eddRow, targetRow)
+        lookupKey.analytic_method = eddRow("H_ClientMethodID").ToString
+        lookupKey.fraction = [Remap](eddRow("Filtered").ToString, "Filtered", eddRow, "fraction", targetRow)
+        lookupKey.analysis_date = "1/1/1900"
+        lookupKey.column_number = "NA"
         ' SPM.H is also the prefix that GetCharacteristicType gives to HandlingCharacteristics
         ' rows.
-        editMask.test_type = "SPM.H"
-        If Not keyValue.Equals(editMask) Then
-            keyValue = editMask
+        lookupKey.test_type = "SPM.H"
+        If Not keyValue.Equals(lookupKey) Then
+            keyValue = lookupKey
             Dim filter As New System.Text.StringBuilder(255)
-            filter.Append("sample_id = '" & editMask.sample_id & "' AND analytic_method = '" & editMask.analytic_method.Replace("'", "''") & "' ")
-            If Not editMask.analysis_date.Equals(Date.MinValue) Then filter.Append(" AND analysis_date = #" & editMask.analysis_date.ToString("yyyy-MM-dd HH:mm:ss") & "# ")
-            If editMask.fraction.Length > 0 Then filter.Append(" AND fraction = '" & editMask.fraction.Replace("'", "''") & "' ")
-            If editMask.column_number.Length > 0 Then filter.Append(" AND column_number = '" & editMask.column_number.Replace("'", "''") & "' ")
-            If editMask.test_type.Length > 0 Then filter.Append(" AND test_type = '" & editMask.test_type.Replace("'", "''") & "' ")
+            filter.Append("sample_id = '" & lookupKey.sample_id & "' AND analytic_method = '" & lookupKey.analytic_method.Replace("'", "''") & "' ")
+            If Not lookupKey.analysis_date.Equals(Date.MinValue) Then filter.Append(" AND analysis_date = #" & lookupKey.analysis_date.ToString("yyyy-MM-dd HH:mm:ss") & "# ")
+            If lookupKey.fraction.Length > 0 Then filter.Append(" AND fraction = '" & lookupKey.fraction.Replace("'", "''") & "' ")
+            If lookupKey.column_number.Length > 0 Then filter.Append(" AND column_number = '" & lookupKey.column_number.Replace("'", "''") & "' ")
+            If lookupKey.test_type.Length > 0 Then filter.Append(" AND test_type = '" & lookupKey.test_type.Replace("'", "''") & "' ")
             Dim dv As System.Data.DataView = targetRow.Table.DataSet.Tables("dt_test").DefaultView
             dv.RowFilter = filter.ToString
             If dv.Count > 0 Then
@@ -219,23 +219,23 @@ Partial Public Class SEDDHandler
     Public Function GetAnalysisGroupTestID(ByVal eddRow As System.Data.DataRow, ByVal targetRow As System.Data.DataRow) As Integer
         Static keyValue As EddCustomHandler.TestAlternateKey
         Static DTValue As Integer
-        Dim editMask As EddCustomHandler.TestAlternateKey
-        editMask.sample_id = Me.GetSampleID(eddRow, targetRow)
-        editMask.analytic_method = eddRow("ClientMethodID").ToString
-        editMask.fraction = [Remap](eddRow("Filtered").ToString, "Filtered", eddRow, "fraction", targetRow)
-        editMask.analysis_date = "1/1/1900"
-        editMask.column_number = "NA"
-        editMask.test_type = [Remap](eddRow("AG_AnalysisType").ToString, "AG_AnalysisType", eddRow, "test_type", targetRow)
+        Dim lookupKey As EddCustomHandler.TestAlternateKey
+        lookupKey.sample_id = Me.GetSampleID(eddRow, targetRow)
+        lookupKey.analytic_method = eddRow("ClientMethodID").ToString
+        lookupKey.fraction = [Remap](eddRow("Filtered").ToString, "Filtered", eddRow, "fraction", targetRow)
+        lookupKey.analysis_date = "1/1/1900"
+        lookupKey.column_number = "NA"
+        lookupKey.test_type = [Remap](eddRow("AG_AnalysisType").ToString, "AG_AnalysisType", eddRow, "test_type", targetRow)
         ' The comparison includes the remapped group type, so two rows with the same sample and
         ' method but different types never share a cached id.
-        If Not keyValue.Equals(editMask) Then
-            keyValue = editMask
+        If Not keyValue.Equals(lookupKey) Then
+            keyValue = lookupKey
             Dim filter As New System.Text.StringBuilder(255)
-            filter.Append("sample_id = '" & editMask.sample_id & "' AND analytic_method = '" & editMask.analytic_method.Replace("'", "''") & "' ")
-            If Not editMask.analysis_date.Equals(Date.MinValue) Then filter.Append(" AND analysis_date = #" & editMask.analysis_date.ToString("yyyy-MM-dd HH:mm:ss") & "# ")
-            If editMask.fraction.Length > 0 Then filter.Append(" AND fraction = '" & editMask.fraction.Replace("'", "''") & "' ")
-            If editMask.column_number.Length > 0 Then filter.Append(" AND column_number = '" & editMask.column_number.Replace("'", "''") & "' ")
-            If editMask.test_type.Length > 0 Then filter.Append(" AND test_type = '" & editMask.test_type.Replace("'", "''") & "' ")
+            filter.Append("sample_id = '" & lookupKey.sample_id & "' AND analytic_method = '" & lookupKey.analytic_method.Replace("'", "''") & "' ")
+            If Not lookupKey.analysis_date.Equals(Date.MinValue) Then filter.Append(" AND analysis_date = #" & lookupKey.analysis_date.ToString("yyyy-MM-dd HH:mm:ss") & "# ")
+            If lookupKey.fraction.Length > 0 Then filter.Append(" AND fraction = '" & lookupKey.fraction.Replace("'", "''") & "' ")
+            If lookupKey.column_number.Length > 0 Then filter.Append(" AND column_number = '" & lookupKey.column_number.Replace("'", "''") & "' ")
+            If lookupKey.test_type.Length > 0 Then filter.Append(" AND test_type = '" & lookupKey.test_type.Replace("'", "''") & "' ")
             Dim dv As System.Data.DataView = targetRow.Table.DataSet.Tables("dt_test").DefaultView
             dv.RowFilter = filter.ToString
             If dv.Count > 0 Then
